@@ -1,0 +1,1899 @@
+Partial Class frmADC
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+		Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmADC))
+		Me.components = New System.ComponentModel.Container()
+		Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)
+		Me.Frame1 = New System.Windows.Forms.GroupBox
+		Me.ScrSampleCounts = New System.Windows.Forms.HScrollBar
+		Me.LblSampleCounts = New System.Windows.Forms.Label
+		Me._txtVolts_15 = New System.Windows.Forms.TextBox
+		Me._txtVolts_14 = New System.Windows.Forms.TextBox
+		Me._txtVolts_13 = New System.Windows.Forms.TextBox
+		Me._txtVolts_12 = New System.Windows.Forms.TextBox
+		Me._txtVolts_11 = New System.Windows.Forms.TextBox
+		Me._txtVolts_10 = New System.Windows.Forms.TextBox
+		Me._txtVolts_9 = New System.Windows.Forms.TextBox
+		Me._txtVolts_8 = New System.Windows.Forms.TextBox
+		Me._txtVolts_7 = New System.Windows.Forms.TextBox
+		Me._txtVolts_6 = New System.Windows.Forms.TextBox
+		Me._txtVolts_5 = New System.Windows.Forms.TextBox
+		Me._txtVolts_4 = New System.Windows.Forms.TextBox
+		Me._txtVolts_3 = New System.Windows.Forms.TextBox
+		Me._txtVolts_2 = New System.Windows.Forms.TextBox
+		Me._txtVolts_1 = New System.Windows.Forms.TextBox
+		Me._txtVolts_0 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_15 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_14 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_13 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_12 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_11 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_10 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_9 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_8 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_7 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_6 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_5 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_4 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_3 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_2 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_1 = New System.Windows.Forms.TextBox
+		Me._txtADCResult_0 = New System.Windows.Forms.TextBox
+		Me._cmbPollListRange_15 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_15 = New System.Windows.Forms.ComboBox
+		Me._optLast_15 = New System.Windows.Forms.RadioButton
+		Me._optLast_14 = New System.Windows.Forms.RadioButton
+		Me._optLast_13 = New System.Windows.Forms.RadioButton
+		Me._optLast_12 = New System.Windows.Forms.RadioButton
+		Me._optLast_11 = New System.Windows.Forms.RadioButton
+		Me._optLast_10 = New System.Windows.Forms.RadioButton
+		Me._optLast_9 = New System.Windows.Forms.RadioButton
+		Me._optLast_8 = New System.Windows.Forms.RadioButton
+		Me._optLast_7 = New System.Windows.Forms.RadioButton
+		Me._optLast_6 = New System.Windows.Forms.RadioButton
+		Me._optLast_5 = New System.Windows.Forms.RadioButton
+		Me._optLast_4 = New System.Windows.Forms.RadioButton
+		Me._optLast_3 = New System.Windows.Forms.RadioButton
+		Me._optLast_2 = New System.Windows.Forms.RadioButton
+		Me._optLast_1 = New System.Windows.Forms.RadioButton
+		Me._optLast_0 = New System.Windows.Forms.RadioButton
+		Me._cmbPollListRange_14 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_13 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_12 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_11 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_10 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_9 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_8 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_7 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_6 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_5 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_4 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_3 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_2 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_1 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListRange_0 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_14 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_13 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_12 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_11 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_10 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_9 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_8 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_7 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_6 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_5 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_4 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_3 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_2 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_0 = New System.Windows.Forms.ComboBox
+		Me._cmbPollListChan_1 = New System.Windows.Forms.ComboBox
+		Me.Label4 = New System.Windows.Forms.Label
+		Me.lblHexDec = New System.Windows.Forms.Label
+		Me.Label3 = New System.Windows.Forms.Label
+		Me.Label2 = New System.Windows.Forms.Label
+		Me.cmbPollListChan = New Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray(components)
+		Me.cmbPollListRange = New Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray(components)
+		Me.optLast = New Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray(components)
+		Me.txtADCResult = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
+		Me.txtVolts = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
+		Me.Frame1.SuspendLayout()
+		Me.SuspendLayout()
+		Me.ToolTip1.Active = True
+		CType(Me.cmbPollListChan, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.cmbPollListRange, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.optLast, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtADCResult, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtVolts, System.ComponentModel.ISupportInitialize).BeginInit()
+		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+		Me.Text = "ADC"
+		Me.ClientSize = New System.Drawing.Size(237, 395)
+		Me.Location = New System.Drawing.Point(508, 267)
+		Me.MaximizeBox = False
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+		Me.MinimizeBox = False
+		Me.ShowInTaskbar = False
+		Me.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+		Me.BackColor = System.Drawing.SystemColors.Control
+		Me.ControlBox = True
+		Me.Enabled = True
+		Me.KeyPreview = False
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		Me.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.HelpButton = False
+		Me.WindowState = System.Windows.Forms.FormWindowState.Normal
+		Me.Name = "frmADC"
+		Me.Frame1.Text = "Oversample Control"
+		Me.Frame1.Size = New System.Drawing.Size(229, 45)
+		Me.Frame1.Location = New System.Drawing.Point(4, 346)
+		Me.Frame1.TabIndex = 84
+		Me.Frame1.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Frame1.BackColor = System.Drawing.SystemColors.Control
+		Me.Frame1.Enabled = True
+		Me.Frame1.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.Frame1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Frame1.Visible = True
+		Me.Frame1.Padding = New System.Windows.Forms.Padding(0)
+		Me.Frame1.Name = "Frame1"
+		Me.ScrSampleCounts.Size = New System.Drawing.Size(169, 17)
+		Me.ScrSampleCounts.LargeChange = 4
+		Me.ScrSampleCounts.Location = New System.Drawing.Point(48, 20)
+		Me.ScrSampleCounts.Maximum = 35
+		Me.ScrSampleCounts.Minimum = 1
+		Me.ScrSampleCounts.TabIndex = 86
+		Me.ScrSampleCounts.Value = 1
+		Me.ScrSampleCounts.CausesValidation = True
+		Me.ScrSampleCounts.Enabled = True
+		Me.ScrSampleCounts.Cursor = System.Windows.Forms.Cursors.Default
+		Me.ScrSampleCounts.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.ScrSampleCounts.SmallChange = 1
+		Me.ScrSampleCounts.TabStop = True
+		Me.ScrSampleCounts.Visible = True
+		Me.ScrSampleCounts.Name = "ScrSampleCounts"
+		Me.LblSampleCounts.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		Me.LblSampleCounts.Text = "1"
+		Me.LblSampleCounts.Size = New System.Drawing.Size(29, 17)
+		Me.LblSampleCounts.Location = New System.Drawing.Point(12, 20)
+		Me.LblSampleCounts.TabIndex = 85
+		Me.LblSampleCounts.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.LblSampleCounts.BackColor = System.Drawing.SystemColors.Control
+		Me.LblSampleCounts.Enabled = True
+		Me.LblSampleCounts.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.LblSampleCounts.Cursor = System.Windows.Forms.Cursors.Default
+		Me.LblSampleCounts.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.LblSampleCounts.UseMnemonic = True
+		Me.LblSampleCounts.Visible = True
+		Me.LblSampleCounts.AutoSize = False
+		Me.LblSampleCounts.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me.LblSampleCounts.Name = "LblSampleCounts"
+		Me._txtVolts_15.AutoSize = False
+		Me._txtVolts_15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_15.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_15.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_15.Location = New System.Drawing.Point(168, 316)
+		Me._txtVolts_15.Multiline = True
+		Me._txtVolts_15.TabIndex = 83
+		Me._txtVolts_15.AcceptsReturn = True
+		Me._txtVolts_15.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_15.CausesValidation = True
+		Me._txtVolts_15.Enabled = True
+		Me._txtVolts_15.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_15.HideSelection = True
+		Me._txtVolts_15.ReadOnly = False
+		Me._txtVolts_15.MaxLength = 0
+		Me._txtVolts_15.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_15.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_15.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_15.TabStop = True
+		Me._txtVolts_15.Visible = True
+		Me._txtVolts_15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_15.Name = "_txtVolts_15"
+		Me._txtVolts_14.AutoSize = False
+		Me._txtVolts_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_14.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_14.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_14.Location = New System.Drawing.Point(168, 296)
+		Me._txtVolts_14.Multiline = True
+		Me._txtVolts_14.TabIndex = 82
+		Me._txtVolts_14.AcceptsReturn = True
+		Me._txtVolts_14.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_14.CausesValidation = True
+		Me._txtVolts_14.Enabled = True
+		Me._txtVolts_14.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_14.HideSelection = True
+		Me._txtVolts_14.ReadOnly = False
+		Me._txtVolts_14.MaxLength = 0
+		Me._txtVolts_14.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_14.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_14.TabStop = True
+		Me._txtVolts_14.Visible = True
+		Me._txtVolts_14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_14.Name = "_txtVolts_14"
+		Me._txtVolts_13.AutoSize = False
+		Me._txtVolts_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_13.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_13.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_13.Location = New System.Drawing.Point(168, 276)
+		Me._txtVolts_13.Multiline = True
+		Me._txtVolts_13.TabIndex = 81
+		Me._txtVolts_13.AcceptsReturn = True
+		Me._txtVolts_13.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_13.CausesValidation = True
+		Me._txtVolts_13.Enabled = True
+		Me._txtVolts_13.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_13.HideSelection = True
+		Me._txtVolts_13.ReadOnly = False
+		Me._txtVolts_13.MaxLength = 0
+		Me._txtVolts_13.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_13.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_13.TabStop = True
+		Me._txtVolts_13.Visible = True
+		Me._txtVolts_13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_13.Name = "_txtVolts_13"
+		Me._txtVolts_12.AutoSize = False
+		Me._txtVolts_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_12.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_12.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_12.Location = New System.Drawing.Point(168, 256)
+		Me._txtVolts_12.Multiline = True
+		Me._txtVolts_12.TabIndex = 80
+		Me._txtVolts_12.AcceptsReturn = True
+		Me._txtVolts_12.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_12.CausesValidation = True
+		Me._txtVolts_12.Enabled = True
+		Me._txtVolts_12.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_12.HideSelection = True
+		Me._txtVolts_12.ReadOnly = False
+		Me._txtVolts_12.MaxLength = 0
+		Me._txtVolts_12.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_12.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_12.TabStop = True
+		Me._txtVolts_12.Visible = True
+		Me._txtVolts_12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_12.Name = "_txtVolts_12"
+		Me._txtVolts_11.AutoSize = False
+		Me._txtVolts_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_11.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_11.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_11.Location = New System.Drawing.Point(168, 236)
+		Me._txtVolts_11.Multiline = True
+		Me._txtVolts_11.TabIndex = 79
+		Me._txtVolts_11.AcceptsReturn = True
+		Me._txtVolts_11.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_11.CausesValidation = True
+		Me._txtVolts_11.Enabled = True
+		Me._txtVolts_11.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_11.HideSelection = True
+		Me._txtVolts_11.ReadOnly = False
+		Me._txtVolts_11.MaxLength = 0
+		Me._txtVolts_11.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_11.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_11.TabStop = True
+		Me._txtVolts_11.Visible = True
+		Me._txtVolts_11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_11.Name = "_txtVolts_11"
+		Me._txtVolts_10.AutoSize = False
+		Me._txtVolts_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_10.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_10.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_10.Location = New System.Drawing.Point(168, 216)
+		Me._txtVolts_10.Multiline = True
+		Me._txtVolts_10.TabIndex = 78
+		Me._txtVolts_10.AcceptsReturn = True
+		Me._txtVolts_10.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_10.CausesValidation = True
+		Me._txtVolts_10.Enabled = True
+		Me._txtVolts_10.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_10.HideSelection = True
+		Me._txtVolts_10.ReadOnly = False
+		Me._txtVolts_10.MaxLength = 0
+		Me._txtVolts_10.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_10.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_10.TabStop = True
+		Me._txtVolts_10.Visible = True
+		Me._txtVolts_10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_10.Name = "_txtVolts_10"
+		Me._txtVolts_9.AutoSize = False
+		Me._txtVolts_9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_9.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_9.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_9.Location = New System.Drawing.Point(168, 196)
+		Me._txtVolts_9.Multiline = True
+		Me._txtVolts_9.TabIndex = 77
+		Me._txtVolts_9.AcceptsReturn = True
+		Me._txtVolts_9.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_9.CausesValidation = True
+		Me._txtVolts_9.Enabled = True
+		Me._txtVolts_9.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_9.HideSelection = True
+		Me._txtVolts_9.ReadOnly = False
+		Me._txtVolts_9.MaxLength = 0
+		Me._txtVolts_9.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_9.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_9.TabStop = True
+		Me._txtVolts_9.Visible = True
+		Me._txtVolts_9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_9.Name = "_txtVolts_9"
+		Me._txtVolts_8.AutoSize = False
+		Me._txtVolts_8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_8.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_8.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_8.Location = New System.Drawing.Point(168, 176)
+		Me._txtVolts_8.Multiline = True
+		Me._txtVolts_8.TabIndex = 76
+		Me._txtVolts_8.AcceptsReturn = True
+		Me._txtVolts_8.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_8.CausesValidation = True
+		Me._txtVolts_8.Enabled = True
+		Me._txtVolts_8.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_8.HideSelection = True
+		Me._txtVolts_8.ReadOnly = False
+		Me._txtVolts_8.MaxLength = 0
+		Me._txtVolts_8.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_8.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_8.TabStop = True
+		Me._txtVolts_8.Visible = True
+		Me._txtVolts_8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_8.Name = "_txtVolts_8"
+		Me._txtVolts_7.AutoSize = False
+		Me._txtVolts_7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_7.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_7.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_7.Location = New System.Drawing.Point(168, 156)
+		Me._txtVolts_7.Multiline = True
+		Me._txtVolts_7.TabIndex = 75
+		Me._txtVolts_7.AcceptsReturn = True
+		Me._txtVolts_7.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_7.CausesValidation = True
+		Me._txtVolts_7.Enabled = True
+		Me._txtVolts_7.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_7.HideSelection = True
+		Me._txtVolts_7.ReadOnly = False
+		Me._txtVolts_7.MaxLength = 0
+		Me._txtVolts_7.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_7.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_7.TabStop = True
+		Me._txtVolts_7.Visible = True
+		Me._txtVolts_7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_7.Name = "_txtVolts_7"
+		Me._txtVolts_6.AutoSize = False
+		Me._txtVolts_6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_6.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_6.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_6.Location = New System.Drawing.Point(168, 136)
+		Me._txtVolts_6.Multiline = True
+		Me._txtVolts_6.TabIndex = 74
+		Me._txtVolts_6.AcceptsReturn = True
+		Me._txtVolts_6.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_6.CausesValidation = True
+		Me._txtVolts_6.Enabled = True
+		Me._txtVolts_6.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_6.HideSelection = True
+		Me._txtVolts_6.ReadOnly = False
+		Me._txtVolts_6.MaxLength = 0
+		Me._txtVolts_6.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_6.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_6.TabStop = True
+		Me._txtVolts_6.Visible = True
+		Me._txtVolts_6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_6.Name = "_txtVolts_6"
+		Me._txtVolts_5.AutoSize = False
+		Me._txtVolts_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_5.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_5.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_5.Location = New System.Drawing.Point(168, 116)
+		Me._txtVolts_5.Multiline = True
+		Me._txtVolts_5.TabIndex = 73
+		Me._txtVolts_5.AcceptsReturn = True
+		Me._txtVolts_5.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_5.CausesValidation = True
+		Me._txtVolts_5.Enabled = True
+		Me._txtVolts_5.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_5.HideSelection = True
+		Me._txtVolts_5.ReadOnly = False
+		Me._txtVolts_5.MaxLength = 0
+		Me._txtVolts_5.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_5.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_5.TabStop = True
+		Me._txtVolts_5.Visible = True
+		Me._txtVolts_5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_5.Name = "_txtVolts_5"
+		Me._txtVolts_4.AutoSize = False
+		Me._txtVolts_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_4.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_4.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_4.Location = New System.Drawing.Point(168, 96)
+		Me._txtVolts_4.Multiline = True
+		Me._txtVolts_4.TabIndex = 72
+		Me._txtVolts_4.AcceptsReturn = True
+		Me._txtVolts_4.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_4.CausesValidation = True
+		Me._txtVolts_4.Enabled = True
+		Me._txtVolts_4.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_4.HideSelection = True
+		Me._txtVolts_4.ReadOnly = False
+		Me._txtVolts_4.MaxLength = 0
+		Me._txtVolts_4.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_4.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_4.TabStop = True
+		Me._txtVolts_4.Visible = True
+		Me._txtVolts_4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_4.Name = "_txtVolts_4"
+		Me._txtVolts_3.AutoSize = False
+		Me._txtVolts_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_3.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_3.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_3.Location = New System.Drawing.Point(168, 76)
+		Me._txtVolts_3.Multiline = True
+		Me._txtVolts_3.TabIndex = 71
+		Me._txtVolts_3.AcceptsReturn = True
+		Me._txtVolts_3.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_3.CausesValidation = True
+		Me._txtVolts_3.Enabled = True
+		Me._txtVolts_3.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_3.HideSelection = True
+		Me._txtVolts_3.ReadOnly = False
+		Me._txtVolts_3.MaxLength = 0
+		Me._txtVolts_3.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_3.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_3.TabStop = True
+		Me._txtVolts_3.Visible = True
+		Me._txtVolts_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_3.Name = "_txtVolts_3"
+		Me._txtVolts_2.AutoSize = False
+		Me._txtVolts_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_2.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_2.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_2.Location = New System.Drawing.Point(168, 56)
+		Me._txtVolts_2.Multiline = True
+		Me._txtVolts_2.TabIndex = 70
+		Me._txtVolts_2.AcceptsReturn = True
+		Me._txtVolts_2.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_2.CausesValidation = True
+		Me._txtVolts_2.Enabled = True
+		Me._txtVolts_2.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_2.HideSelection = True
+		Me._txtVolts_2.ReadOnly = False
+		Me._txtVolts_2.MaxLength = 0
+		Me._txtVolts_2.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_2.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_2.TabStop = True
+		Me._txtVolts_2.Visible = True
+		Me._txtVolts_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_2.Name = "_txtVolts_2"
+		Me._txtVolts_1.AutoSize = False
+		Me._txtVolts_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_1.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_1.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_1.Location = New System.Drawing.Point(168, 36)
+		Me._txtVolts_1.Multiline = True
+		Me._txtVolts_1.TabIndex = 69
+		Me._txtVolts_1.AcceptsReturn = True
+		Me._txtVolts_1.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_1.CausesValidation = True
+		Me._txtVolts_1.Enabled = True
+		Me._txtVolts_1.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_1.HideSelection = True
+		Me._txtVolts_1.ReadOnly = False
+		Me._txtVolts_1.MaxLength = 0
+		Me._txtVolts_1.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_1.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_1.TabStop = True
+		Me._txtVolts_1.Visible = True
+		Me._txtVolts_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_1.Name = "_txtVolts_1"
+		Me._txtVolts_0.AutoSize = False
+		Me._txtVolts_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtVolts_0.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtVolts_0.Size = New System.Drawing.Size(65, 21)
+		Me._txtVolts_0.Location = New System.Drawing.Point(168, 16)
+		Me._txtVolts_0.Multiline = True
+		Me._txtVolts_0.TabIndex = 66
+		Me._txtVolts_0.AcceptsReturn = True
+		Me._txtVolts_0.BackColor = System.Drawing.SystemColors.Window
+		Me._txtVolts_0.CausesValidation = True
+		Me._txtVolts_0.Enabled = True
+		Me._txtVolts_0.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtVolts_0.HideSelection = True
+		Me._txtVolts_0.ReadOnly = False
+		Me._txtVolts_0.MaxLength = 0
+		Me._txtVolts_0.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtVolts_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtVolts_0.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtVolts_0.TabStop = True
+		Me._txtVolts_0.Visible = True
+		Me._txtVolts_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtVolts_0.Name = "_txtVolts_0"
+		Me._txtADCResult_15.AutoSize = False
+		Me._txtADCResult_15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_15.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_15.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_15.Location = New System.Drawing.Point(116, 316)
+		Me._txtADCResult_15.Multiline = True
+		Me._txtADCResult_15.TabIndex = 65
+		Me._txtADCResult_15.AcceptsReturn = True
+		Me._txtADCResult_15.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_15.CausesValidation = True
+		Me._txtADCResult_15.Enabled = True
+		Me._txtADCResult_15.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_15.HideSelection = True
+		Me._txtADCResult_15.ReadOnly = False
+		Me._txtADCResult_15.MaxLength = 0
+		Me._txtADCResult_15.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_15.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_15.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_15.TabStop = True
+		Me._txtADCResult_15.Visible = True
+		Me._txtADCResult_15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_15.Name = "_txtADCResult_15"
+		Me._txtADCResult_14.AutoSize = False
+		Me._txtADCResult_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_14.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_14.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_14.Location = New System.Drawing.Point(116, 296)
+		Me._txtADCResult_14.Multiline = True
+		Me._txtADCResult_14.TabIndex = 64
+		Me._txtADCResult_14.AcceptsReturn = True
+		Me._txtADCResult_14.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_14.CausesValidation = True
+		Me._txtADCResult_14.Enabled = True
+		Me._txtADCResult_14.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_14.HideSelection = True
+		Me._txtADCResult_14.ReadOnly = False
+		Me._txtADCResult_14.MaxLength = 0
+		Me._txtADCResult_14.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_14.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_14.TabStop = True
+		Me._txtADCResult_14.Visible = True
+		Me._txtADCResult_14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_14.Name = "_txtADCResult_14"
+		Me._txtADCResult_13.AutoSize = False
+		Me._txtADCResult_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_13.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_13.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_13.Location = New System.Drawing.Point(116, 276)
+		Me._txtADCResult_13.Multiline = True
+		Me._txtADCResult_13.TabIndex = 63
+		Me._txtADCResult_13.AcceptsReturn = True
+		Me._txtADCResult_13.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_13.CausesValidation = True
+		Me._txtADCResult_13.Enabled = True
+		Me._txtADCResult_13.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_13.HideSelection = True
+		Me._txtADCResult_13.ReadOnly = False
+		Me._txtADCResult_13.MaxLength = 0
+		Me._txtADCResult_13.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_13.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_13.TabStop = True
+		Me._txtADCResult_13.Visible = True
+		Me._txtADCResult_13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_13.Name = "_txtADCResult_13"
+		Me._txtADCResult_12.AutoSize = False
+		Me._txtADCResult_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_12.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_12.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_12.Location = New System.Drawing.Point(116, 256)
+		Me._txtADCResult_12.Multiline = True
+		Me._txtADCResult_12.TabIndex = 62
+		Me._txtADCResult_12.AcceptsReturn = True
+		Me._txtADCResult_12.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_12.CausesValidation = True
+		Me._txtADCResult_12.Enabled = True
+		Me._txtADCResult_12.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_12.HideSelection = True
+		Me._txtADCResult_12.ReadOnly = False
+		Me._txtADCResult_12.MaxLength = 0
+		Me._txtADCResult_12.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_12.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_12.TabStop = True
+		Me._txtADCResult_12.Visible = True
+		Me._txtADCResult_12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_12.Name = "_txtADCResult_12"
+		Me._txtADCResult_11.AutoSize = False
+		Me._txtADCResult_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_11.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_11.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_11.Location = New System.Drawing.Point(116, 236)
+		Me._txtADCResult_11.Multiline = True
+		Me._txtADCResult_11.TabIndex = 61
+		Me._txtADCResult_11.AcceptsReturn = True
+		Me._txtADCResult_11.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_11.CausesValidation = True
+		Me._txtADCResult_11.Enabled = True
+		Me._txtADCResult_11.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_11.HideSelection = True
+		Me._txtADCResult_11.ReadOnly = False
+		Me._txtADCResult_11.MaxLength = 0
+		Me._txtADCResult_11.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_11.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_11.TabStop = True
+		Me._txtADCResult_11.Visible = True
+		Me._txtADCResult_11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_11.Name = "_txtADCResult_11"
+		Me._txtADCResult_10.AutoSize = False
+		Me._txtADCResult_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_10.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_10.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_10.Location = New System.Drawing.Point(116, 216)
+		Me._txtADCResult_10.Multiline = True
+		Me._txtADCResult_10.TabIndex = 60
+		Me._txtADCResult_10.AcceptsReturn = True
+		Me._txtADCResult_10.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_10.CausesValidation = True
+		Me._txtADCResult_10.Enabled = True
+		Me._txtADCResult_10.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_10.HideSelection = True
+		Me._txtADCResult_10.ReadOnly = False
+		Me._txtADCResult_10.MaxLength = 0
+		Me._txtADCResult_10.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_10.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_10.TabStop = True
+		Me._txtADCResult_10.Visible = True
+		Me._txtADCResult_10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_10.Name = "_txtADCResult_10"
+		Me._txtADCResult_9.AutoSize = False
+		Me._txtADCResult_9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_9.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_9.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_9.Location = New System.Drawing.Point(116, 196)
+		Me._txtADCResult_9.Multiline = True
+		Me._txtADCResult_9.TabIndex = 59
+		Me._txtADCResult_9.AcceptsReturn = True
+		Me._txtADCResult_9.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_9.CausesValidation = True
+		Me._txtADCResult_9.Enabled = True
+		Me._txtADCResult_9.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_9.HideSelection = True
+		Me._txtADCResult_9.ReadOnly = False
+		Me._txtADCResult_9.MaxLength = 0
+		Me._txtADCResult_9.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_9.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_9.TabStop = True
+		Me._txtADCResult_9.Visible = True
+		Me._txtADCResult_9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_9.Name = "_txtADCResult_9"
+		Me._txtADCResult_8.AutoSize = False
+		Me._txtADCResult_8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_8.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_8.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_8.Location = New System.Drawing.Point(116, 176)
+		Me._txtADCResult_8.Multiline = True
+		Me._txtADCResult_8.TabIndex = 58
+		Me._txtADCResult_8.AcceptsReturn = True
+		Me._txtADCResult_8.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_8.CausesValidation = True
+		Me._txtADCResult_8.Enabled = True
+		Me._txtADCResult_8.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_8.HideSelection = True
+		Me._txtADCResult_8.ReadOnly = False
+		Me._txtADCResult_8.MaxLength = 0
+		Me._txtADCResult_8.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_8.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_8.TabStop = True
+		Me._txtADCResult_8.Visible = True
+		Me._txtADCResult_8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_8.Name = "_txtADCResult_8"
+		Me._txtADCResult_7.AutoSize = False
+		Me._txtADCResult_7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_7.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_7.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_7.Location = New System.Drawing.Point(116, 156)
+		Me._txtADCResult_7.Multiline = True
+		Me._txtADCResult_7.TabIndex = 57
+		Me._txtADCResult_7.AcceptsReturn = True
+		Me._txtADCResult_7.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_7.CausesValidation = True
+		Me._txtADCResult_7.Enabled = True
+		Me._txtADCResult_7.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_7.HideSelection = True
+		Me._txtADCResult_7.ReadOnly = False
+		Me._txtADCResult_7.MaxLength = 0
+		Me._txtADCResult_7.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_7.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_7.TabStop = True
+		Me._txtADCResult_7.Visible = True
+		Me._txtADCResult_7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_7.Name = "_txtADCResult_7"
+		Me._txtADCResult_6.AutoSize = False
+		Me._txtADCResult_6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_6.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_6.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_6.Location = New System.Drawing.Point(116, 136)
+		Me._txtADCResult_6.Multiline = True
+		Me._txtADCResult_6.TabIndex = 56
+		Me._txtADCResult_6.AcceptsReturn = True
+		Me._txtADCResult_6.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_6.CausesValidation = True
+		Me._txtADCResult_6.Enabled = True
+		Me._txtADCResult_6.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_6.HideSelection = True
+		Me._txtADCResult_6.ReadOnly = False
+		Me._txtADCResult_6.MaxLength = 0
+		Me._txtADCResult_6.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_6.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_6.TabStop = True
+		Me._txtADCResult_6.Visible = True
+		Me._txtADCResult_6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_6.Name = "_txtADCResult_6"
+		Me._txtADCResult_5.AutoSize = False
+		Me._txtADCResult_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_5.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_5.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_5.Location = New System.Drawing.Point(116, 116)
+		Me._txtADCResult_5.Multiline = True
+		Me._txtADCResult_5.TabIndex = 55
+		Me._txtADCResult_5.AcceptsReturn = True
+		Me._txtADCResult_5.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_5.CausesValidation = True
+		Me._txtADCResult_5.Enabled = True
+		Me._txtADCResult_5.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_5.HideSelection = True
+		Me._txtADCResult_5.ReadOnly = False
+		Me._txtADCResult_5.MaxLength = 0
+		Me._txtADCResult_5.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_5.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_5.TabStop = True
+		Me._txtADCResult_5.Visible = True
+		Me._txtADCResult_5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_5.Name = "_txtADCResult_5"
+		Me._txtADCResult_4.AutoSize = False
+		Me._txtADCResult_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_4.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_4.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_4.Location = New System.Drawing.Point(116, 96)
+		Me._txtADCResult_4.Multiline = True
+		Me._txtADCResult_4.TabIndex = 54
+		Me._txtADCResult_4.AcceptsReturn = True
+		Me._txtADCResult_4.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_4.CausesValidation = True
+		Me._txtADCResult_4.Enabled = True
+		Me._txtADCResult_4.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_4.HideSelection = True
+		Me._txtADCResult_4.ReadOnly = False
+		Me._txtADCResult_4.MaxLength = 0
+		Me._txtADCResult_4.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_4.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_4.TabStop = True
+		Me._txtADCResult_4.Visible = True
+		Me._txtADCResult_4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_4.Name = "_txtADCResult_4"
+		Me._txtADCResult_3.AutoSize = False
+		Me._txtADCResult_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_3.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_3.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_3.Location = New System.Drawing.Point(116, 76)
+		Me._txtADCResult_3.Multiline = True
+		Me._txtADCResult_3.TabIndex = 53
+		Me._txtADCResult_3.AcceptsReturn = True
+		Me._txtADCResult_3.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_3.CausesValidation = True
+		Me._txtADCResult_3.Enabled = True
+		Me._txtADCResult_3.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_3.HideSelection = True
+		Me._txtADCResult_3.ReadOnly = False
+		Me._txtADCResult_3.MaxLength = 0
+		Me._txtADCResult_3.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_3.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_3.TabStop = True
+		Me._txtADCResult_3.Visible = True
+		Me._txtADCResult_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_3.Name = "_txtADCResult_3"
+		Me._txtADCResult_2.AutoSize = False
+		Me._txtADCResult_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_2.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_2.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_2.Location = New System.Drawing.Point(116, 56)
+		Me._txtADCResult_2.Multiline = True
+		Me._txtADCResult_2.TabIndex = 52
+		Me._txtADCResult_2.AcceptsReturn = True
+		Me._txtADCResult_2.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_2.CausesValidation = True
+		Me._txtADCResult_2.Enabled = True
+		Me._txtADCResult_2.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_2.HideSelection = True
+		Me._txtADCResult_2.ReadOnly = False
+		Me._txtADCResult_2.MaxLength = 0
+		Me._txtADCResult_2.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_2.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_2.TabStop = True
+		Me._txtADCResult_2.Visible = True
+		Me._txtADCResult_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_2.Name = "_txtADCResult_2"
+		Me._txtADCResult_1.AutoSize = False
+		Me._txtADCResult_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_1.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_1.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_1.Location = New System.Drawing.Point(116, 36)
+		Me._txtADCResult_1.Multiline = True
+		Me._txtADCResult_1.TabIndex = 51
+		Me._txtADCResult_1.AcceptsReturn = True
+		Me._txtADCResult_1.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_1.CausesValidation = True
+		Me._txtADCResult_1.Enabled = True
+		Me._txtADCResult_1.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_1.HideSelection = True
+		Me._txtADCResult_1.ReadOnly = False
+		Me._txtADCResult_1.MaxLength = 0
+		Me._txtADCResult_1.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_1.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_1.TabStop = True
+		Me._txtADCResult_1.Visible = True
+		Me._txtADCResult_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_1.Name = "_txtADCResult_1"
+		Me._txtADCResult_0.AutoSize = False
+		Me._txtADCResult_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._txtADCResult_0.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._txtADCResult_0.Size = New System.Drawing.Size(49, 21)
+		Me._txtADCResult_0.Location = New System.Drawing.Point(116, 16)
+		Me._txtADCResult_0.Multiline = True
+		Me._txtADCResult_0.TabIndex = 50
+		Me._txtADCResult_0.AcceptsReturn = True
+		Me._txtADCResult_0.BackColor = System.Drawing.SystemColors.Window
+		Me._txtADCResult_0.CausesValidation = True
+		Me._txtADCResult_0.Enabled = True
+		Me._txtADCResult_0.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._txtADCResult_0.HideSelection = True
+		Me._txtADCResult_0.ReadOnly = False
+		Me._txtADCResult_0.MaxLength = 0
+		Me._txtADCResult_0.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._txtADCResult_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._txtADCResult_0.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._txtADCResult_0.TabStop = True
+		Me._txtADCResult_0.Visible = True
+		Me._txtADCResult_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._txtADCResult_0.Name = "_txtADCResult_0"
+		Me._cmbPollListRange_15.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_15.Location = New System.Drawing.Point(68, 316)
+		Me._cmbPollListRange_15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_15.TabIndex = 47
+		Me._cmbPollListRange_15.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_15.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_15.CausesValidation = True
+		Me._cmbPollListRange_15.Enabled = True
+		Me._cmbPollListRange_15.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_15.IntegralHeight = True
+		Me._cmbPollListRange_15.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_15.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_15.Sorted = False
+		Me._cmbPollListRange_15.TabStop = True
+		Me._cmbPollListRange_15.Visible = True
+		Me._cmbPollListRange_15.Name = "_cmbPollListRange_15"
+		Me._cmbPollListChan_15.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_15.Location = New System.Drawing.Point(20, 316)
+		Me._cmbPollListChan_15.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_15.TabIndex = 46
+		Me._cmbPollListChan_15.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_15.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_15.CausesValidation = True
+		Me._cmbPollListChan_15.Enabled = True
+		Me._cmbPollListChan_15.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_15.IntegralHeight = True
+		Me._cmbPollListChan_15.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_15.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_15.Sorted = False
+		Me._cmbPollListChan_15.TabStop = True
+		Me._cmbPollListChan_15.Visible = True
+		Me._cmbPollListChan_15.Name = "_cmbPollListChan_15"
+		Me._optLast_15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_15.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_15.Location = New System.Drawing.Point(4, 320)
+		Me._optLast_15.TabIndex = 45
+		Me._optLast_15.Checked = True
+		Me._optLast_15.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_15.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_15.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_15.CausesValidation = True
+		Me._optLast_15.Enabled = True
+		Me._optLast_15.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_15.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_15.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_15.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_15.TabStop = True
+		Me._optLast_15.Visible = True
+		Me._optLast_15.Name = "_optLast_15"
+		Me._optLast_14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_14.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_14.Location = New System.Drawing.Point(4, 300)
+		Me._optLast_14.TabIndex = 44
+		Me._optLast_14.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_14.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_14.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_14.CausesValidation = True
+		Me._optLast_14.Enabled = True
+		Me._optLast_14.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_14.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_14.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_14.TabStop = True
+		Me._optLast_14.Checked = False
+		Me._optLast_14.Visible = True
+		Me._optLast_14.Name = "_optLast_14"
+		Me._optLast_13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_13.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_13.Location = New System.Drawing.Point(4, 280)
+		Me._optLast_13.TabIndex = 43
+		Me._optLast_13.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_13.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_13.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_13.CausesValidation = True
+		Me._optLast_13.Enabled = True
+		Me._optLast_13.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_13.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_13.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_13.TabStop = True
+		Me._optLast_13.Checked = False
+		Me._optLast_13.Visible = True
+		Me._optLast_13.Name = "_optLast_13"
+		Me._optLast_12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_12.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_12.Location = New System.Drawing.Point(4, 260)
+		Me._optLast_12.TabIndex = 42
+		Me._optLast_12.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_12.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_12.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_12.CausesValidation = True
+		Me._optLast_12.Enabled = True
+		Me._optLast_12.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_12.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_12.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_12.TabStop = True
+		Me._optLast_12.Checked = False
+		Me._optLast_12.Visible = True
+		Me._optLast_12.Name = "_optLast_12"
+		Me._optLast_11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_11.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_11.Location = New System.Drawing.Point(4, 240)
+		Me._optLast_11.TabIndex = 41
+		Me._optLast_11.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_11.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_11.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_11.CausesValidation = True
+		Me._optLast_11.Enabled = True
+		Me._optLast_11.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_11.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_11.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_11.TabStop = True
+		Me._optLast_11.Checked = False
+		Me._optLast_11.Visible = True
+		Me._optLast_11.Name = "_optLast_11"
+		Me._optLast_10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_10.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_10.Location = New System.Drawing.Point(4, 220)
+		Me._optLast_10.TabIndex = 40
+		Me._optLast_10.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_10.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_10.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_10.CausesValidation = True
+		Me._optLast_10.Enabled = True
+		Me._optLast_10.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_10.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_10.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_10.TabStop = True
+		Me._optLast_10.Checked = False
+		Me._optLast_10.Visible = True
+		Me._optLast_10.Name = "_optLast_10"
+		Me._optLast_9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_9.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_9.Location = New System.Drawing.Point(4, 200)
+		Me._optLast_9.TabIndex = 39
+		Me._optLast_9.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_9.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_9.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_9.CausesValidation = True
+		Me._optLast_9.Enabled = True
+		Me._optLast_9.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_9.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_9.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_9.TabStop = True
+		Me._optLast_9.Checked = False
+		Me._optLast_9.Visible = True
+		Me._optLast_9.Name = "_optLast_9"
+		Me._optLast_8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_8.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_8.Location = New System.Drawing.Point(4, 180)
+		Me._optLast_8.TabIndex = 38
+		Me._optLast_8.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_8.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_8.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_8.CausesValidation = True
+		Me._optLast_8.Enabled = True
+		Me._optLast_8.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_8.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_8.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_8.TabStop = True
+		Me._optLast_8.Checked = False
+		Me._optLast_8.Visible = True
+		Me._optLast_8.Name = "_optLast_8"
+		Me._optLast_7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_7.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_7.Location = New System.Drawing.Point(4, 160)
+		Me._optLast_7.TabIndex = 37
+		Me._optLast_7.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_7.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_7.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_7.CausesValidation = True
+		Me._optLast_7.Enabled = True
+		Me._optLast_7.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_7.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_7.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_7.TabStop = True
+		Me._optLast_7.Checked = False
+		Me._optLast_7.Visible = True
+		Me._optLast_7.Name = "_optLast_7"
+		Me._optLast_6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_6.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_6.Location = New System.Drawing.Point(4, 140)
+		Me._optLast_6.TabIndex = 36
+		Me._optLast_6.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_6.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_6.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_6.CausesValidation = True
+		Me._optLast_6.Enabled = True
+		Me._optLast_6.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_6.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_6.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_6.TabStop = True
+		Me._optLast_6.Checked = False
+		Me._optLast_6.Visible = True
+		Me._optLast_6.Name = "_optLast_6"
+		Me._optLast_5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_5.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_5.Location = New System.Drawing.Point(4, 120)
+		Me._optLast_5.TabIndex = 35
+		Me._optLast_5.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_5.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_5.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_5.CausesValidation = True
+		Me._optLast_5.Enabled = True
+		Me._optLast_5.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_5.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_5.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_5.TabStop = True
+		Me._optLast_5.Checked = False
+		Me._optLast_5.Visible = True
+		Me._optLast_5.Name = "_optLast_5"
+		Me._optLast_4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_4.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_4.Location = New System.Drawing.Point(4, 100)
+		Me._optLast_4.TabIndex = 34
+		Me._optLast_4.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_4.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_4.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_4.CausesValidation = True
+		Me._optLast_4.Enabled = True
+		Me._optLast_4.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_4.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_4.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_4.TabStop = True
+		Me._optLast_4.Checked = False
+		Me._optLast_4.Visible = True
+		Me._optLast_4.Name = "_optLast_4"
+		Me._optLast_3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_3.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_3.Location = New System.Drawing.Point(4, 80)
+		Me._optLast_3.TabIndex = 33
+		Me._optLast_3.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_3.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_3.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_3.CausesValidation = True
+		Me._optLast_3.Enabled = True
+		Me._optLast_3.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_3.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_3.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_3.TabStop = True
+		Me._optLast_3.Checked = False
+		Me._optLast_3.Visible = True
+		Me._optLast_3.Name = "_optLast_3"
+		Me._optLast_2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_2.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_2.Location = New System.Drawing.Point(4, 60)
+		Me._optLast_2.TabIndex = 32
+		Me._optLast_2.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_2.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_2.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_2.CausesValidation = True
+		Me._optLast_2.Enabled = True
+		Me._optLast_2.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_2.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_2.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_2.TabStop = True
+		Me._optLast_2.Checked = False
+		Me._optLast_2.Visible = True
+		Me._optLast_2.Name = "_optLast_2"
+		Me._optLast_1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_1.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_1.Location = New System.Drawing.Point(4, 40)
+		Me._optLast_1.TabIndex = 31
+		Me._optLast_1.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_1.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_1.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_1.CausesValidation = True
+		Me._optLast_1.Enabled = True
+		Me._optLast_1.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_1.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_1.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_1.TabStop = True
+		Me._optLast_1.Checked = False
+		Me._optLast_1.Visible = True
+		Me._optLast_1.Name = "_optLast_1"
+		Me._optLast_0.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_0.Size = New System.Drawing.Size(13, 13)
+		Me._optLast_0.Location = New System.Drawing.Point(4, 20)
+		Me._optLast_0.TabIndex = 30
+		Me._optLast_0.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._optLast_0.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._optLast_0.BackColor = System.Drawing.SystemColors.Control
+		Me._optLast_0.CausesValidation = True
+		Me._optLast_0.Enabled = True
+		Me._optLast_0.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._optLast_0.Cursor = System.Windows.Forms.Cursors.Default
+		Me._optLast_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._optLast_0.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._optLast_0.TabStop = True
+		Me._optLast_0.Checked = False
+		Me._optLast_0.Visible = True
+		Me._optLast_0.Name = "_optLast_0"
+		Me._cmbPollListRange_14.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_14.Location = New System.Drawing.Point(68, 296)
+		Me._cmbPollListRange_14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_14.TabIndex = 29
+		Me._cmbPollListRange_14.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_14.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_14.CausesValidation = True
+		Me._cmbPollListRange_14.Enabled = True
+		Me._cmbPollListRange_14.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_14.IntegralHeight = True
+		Me._cmbPollListRange_14.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_14.Sorted = False
+		Me._cmbPollListRange_14.TabStop = True
+		Me._cmbPollListRange_14.Visible = True
+		Me._cmbPollListRange_14.Name = "_cmbPollListRange_14"
+		Me._cmbPollListRange_13.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_13.Location = New System.Drawing.Point(68, 276)
+		Me._cmbPollListRange_13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_13.TabIndex = 28
+		Me._cmbPollListRange_13.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_13.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_13.CausesValidation = True
+		Me._cmbPollListRange_13.Enabled = True
+		Me._cmbPollListRange_13.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_13.IntegralHeight = True
+		Me._cmbPollListRange_13.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_13.Sorted = False
+		Me._cmbPollListRange_13.TabStop = True
+		Me._cmbPollListRange_13.Visible = True
+		Me._cmbPollListRange_13.Name = "_cmbPollListRange_13"
+		Me._cmbPollListRange_12.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_12.Location = New System.Drawing.Point(68, 256)
+		Me._cmbPollListRange_12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_12.TabIndex = 27
+		Me._cmbPollListRange_12.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_12.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_12.CausesValidation = True
+		Me._cmbPollListRange_12.Enabled = True
+		Me._cmbPollListRange_12.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_12.IntegralHeight = True
+		Me._cmbPollListRange_12.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_12.Sorted = False
+		Me._cmbPollListRange_12.TabStop = True
+		Me._cmbPollListRange_12.Visible = True
+		Me._cmbPollListRange_12.Name = "_cmbPollListRange_12"
+		Me._cmbPollListRange_11.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_11.Location = New System.Drawing.Point(68, 236)
+		Me._cmbPollListRange_11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_11.TabIndex = 26
+		Me._cmbPollListRange_11.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_11.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_11.CausesValidation = True
+		Me._cmbPollListRange_11.Enabled = True
+		Me._cmbPollListRange_11.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_11.IntegralHeight = True
+		Me._cmbPollListRange_11.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_11.Sorted = False
+		Me._cmbPollListRange_11.TabStop = True
+		Me._cmbPollListRange_11.Visible = True
+		Me._cmbPollListRange_11.Name = "_cmbPollListRange_11"
+		Me._cmbPollListRange_10.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_10.Location = New System.Drawing.Point(68, 216)
+		Me._cmbPollListRange_10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_10.TabIndex = 25
+		Me._cmbPollListRange_10.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_10.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_10.CausesValidation = True
+		Me._cmbPollListRange_10.Enabled = True
+		Me._cmbPollListRange_10.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_10.IntegralHeight = True
+		Me._cmbPollListRange_10.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_10.Sorted = False
+		Me._cmbPollListRange_10.TabStop = True
+		Me._cmbPollListRange_10.Visible = True
+		Me._cmbPollListRange_10.Name = "_cmbPollListRange_10"
+		Me._cmbPollListRange_9.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_9.Location = New System.Drawing.Point(68, 196)
+		Me._cmbPollListRange_9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_9.TabIndex = 24
+		Me._cmbPollListRange_9.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_9.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_9.CausesValidation = True
+		Me._cmbPollListRange_9.Enabled = True
+		Me._cmbPollListRange_9.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_9.IntegralHeight = True
+		Me._cmbPollListRange_9.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_9.Sorted = False
+		Me._cmbPollListRange_9.TabStop = True
+		Me._cmbPollListRange_9.Visible = True
+		Me._cmbPollListRange_9.Name = "_cmbPollListRange_9"
+		Me._cmbPollListRange_8.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_8.Location = New System.Drawing.Point(68, 176)
+		Me._cmbPollListRange_8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_8.TabIndex = 23
+		Me._cmbPollListRange_8.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_8.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_8.CausesValidation = True
+		Me._cmbPollListRange_8.Enabled = True
+		Me._cmbPollListRange_8.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_8.IntegralHeight = True
+		Me._cmbPollListRange_8.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_8.Sorted = False
+		Me._cmbPollListRange_8.TabStop = True
+		Me._cmbPollListRange_8.Visible = True
+		Me._cmbPollListRange_8.Name = "_cmbPollListRange_8"
+		Me._cmbPollListRange_7.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_7.Location = New System.Drawing.Point(68, 156)
+		Me._cmbPollListRange_7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_7.TabIndex = 22
+		Me._cmbPollListRange_7.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_7.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_7.CausesValidation = True
+		Me._cmbPollListRange_7.Enabled = True
+		Me._cmbPollListRange_7.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_7.IntegralHeight = True
+		Me._cmbPollListRange_7.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_7.Sorted = False
+		Me._cmbPollListRange_7.TabStop = True
+		Me._cmbPollListRange_7.Visible = True
+		Me._cmbPollListRange_7.Name = "_cmbPollListRange_7"
+		Me._cmbPollListRange_6.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_6.Location = New System.Drawing.Point(68, 136)
+		Me._cmbPollListRange_6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_6.TabIndex = 21
+		Me._cmbPollListRange_6.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_6.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_6.CausesValidation = True
+		Me._cmbPollListRange_6.Enabled = True
+		Me._cmbPollListRange_6.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_6.IntegralHeight = True
+		Me._cmbPollListRange_6.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_6.Sorted = False
+		Me._cmbPollListRange_6.TabStop = True
+		Me._cmbPollListRange_6.Visible = True
+		Me._cmbPollListRange_6.Name = "_cmbPollListRange_6"
+		Me._cmbPollListRange_5.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_5.Location = New System.Drawing.Point(68, 116)
+		Me._cmbPollListRange_5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_5.TabIndex = 20
+		Me._cmbPollListRange_5.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_5.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_5.CausesValidation = True
+		Me._cmbPollListRange_5.Enabled = True
+		Me._cmbPollListRange_5.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_5.IntegralHeight = True
+		Me._cmbPollListRange_5.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_5.Sorted = False
+		Me._cmbPollListRange_5.TabStop = True
+		Me._cmbPollListRange_5.Visible = True
+		Me._cmbPollListRange_5.Name = "_cmbPollListRange_5"
+		Me._cmbPollListRange_4.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_4.Location = New System.Drawing.Point(68, 96)
+		Me._cmbPollListRange_4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_4.TabIndex = 19
+		Me._cmbPollListRange_4.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_4.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_4.CausesValidation = True
+		Me._cmbPollListRange_4.Enabled = True
+		Me._cmbPollListRange_4.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_4.IntegralHeight = True
+		Me._cmbPollListRange_4.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_4.Sorted = False
+		Me._cmbPollListRange_4.TabStop = True
+		Me._cmbPollListRange_4.Visible = True
+		Me._cmbPollListRange_4.Name = "_cmbPollListRange_4"
+		Me._cmbPollListRange_3.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_3.Location = New System.Drawing.Point(68, 76)
+		Me._cmbPollListRange_3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_3.TabIndex = 18
+		Me._cmbPollListRange_3.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_3.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_3.CausesValidation = True
+		Me._cmbPollListRange_3.Enabled = True
+		Me._cmbPollListRange_3.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_3.IntegralHeight = True
+		Me._cmbPollListRange_3.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_3.Sorted = False
+		Me._cmbPollListRange_3.TabStop = True
+		Me._cmbPollListRange_3.Visible = True
+		Me._cmbPollListRange_3.Name = "_cmbPollListRange_3"
+		Me._cmbPollListRange_2.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_2.Location = New System.Drawing.Point(68, 56)
+		Me._cmbPollListRange_2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_2.TabIndex = 17
+		Me._cmbPollListRange_2.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_2.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_2.CausesValidation = True
+		Me._cmbPollListRange_2.Enabled = True
+		Me._cmbPollListRange_2.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_2.IntegralHeight = True
+		Me._cmbPollListRange_2.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_2.Sorted = False
+		Me._cmbPollListRange_2.TabStop = True
+		Me._cmbPollListRange_2.Visible = True
+		Me._cmbPollListRange_2.Name = "_cmbPollListRange_2"
+		Me._cmbPollListRange_1.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_1.Location = New System.Drawing.Point(68, 36)
+		Me._cmbPollListRange_1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_1.TabIndex = 16
+		Me._cmbPollListRange_1.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_1.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_1.CausesValidation = True
+		Me._cmbPollListRange_1.Enabled = True
+		Me._cmbPollListRange_1.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_1.IntegralHeight = True
+		Me._cmbPollListRange_1.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_1.Sorted = False
+		Me._cmbPollListRange_1.TabStop = True
+		Me._cmbPollListRange_1.Visible = True
+		Me._cmbPollListRange_1.Name = "_cmbPollListRange_1"
+		Me._cmbPollListRange_0.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListRange_0.Location = New System.Drawing.Point(68, 16)
+		Me._cmbPollListRange_0.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListRange_0.TabIndex = 15
+		Me._cmbPollListRange_0.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListRange_0.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListRange_0.CausesValidation = True
+		Me._cmbPollListRange_0.Enabled = True
+		Me._cmbPollListRange_0.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListRange_0.IntegralHeight = True
+		Me._cmbPollListRange_0.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListRange_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListRange_0.Sorted = False
+		Me._cmbPollListRange_0.TabStop = True
+		Me._cmbPollListRange_0.Visible = True
+		Me._cmbPollListRange_0.Name = "_cmbPollListRange_0"
+		Me._cmbPollListChan_14.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_14.Location = New System.Drawing.Point(20, 296)
+		Me._cmbPollListChan_14.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_14.TabIndex = 14
+		Me._cmbPollListChan_14.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_14.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_14.CausesValidation = True
+		Me._cmbPollListChan_14.Enabled = True
+		Me._cmbPollListChan_14.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_14.IntegralHeight = True
+		Me._cmbPollListChan_14.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_14.Sorted = False
+		Me._cmbPollListChan_14.TabStop = True
+		Me._cmbPollListChan_14.Visible = True
+		Me._cmbPollListChan_14.Name = "_cmbPollListChan_14"
+		Me._cmbPollListChan_13.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_13.Location = New System.Drawing.Point(20, 276)
+		Me._cmbPollListChan_13.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_13.TabIndex = 13
+		Me._cmbPollListChan_13.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_13.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_13.CausesValidation = True
+		Me._cmbPollListChan_13.Enabled = True
+		Me._cmbPollListChan_13.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_13.IntegralHeight = True
+		Me._cmbPollListChan_13.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_13.Sorted = False
+		Me._cmbPollListChan_13.TabStop = True
+		Me._cmbPollListChan_13.Visible = True
+		Me._cmbPollListChan_13.Name = "_cmbPollListChan_13"
+		Me._cmbPollListChan_12.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_12.Location = New System.Drawing.Point(20, 256)
+		Me._cmbPollListChan_12.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_12.TabIndex = 12
+		Me._cmbPollListChan_12.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_12.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_12.CausesValidation = True
+		Me._cmbPollListChan_12.Enabled = True
+		Me._cmbPollListChan_12.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_12.IntegralHeight = True
+		Me._cmbPollListChan_12.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_12.Sorted = False
+		Me._cmbPollListChan_12.TabStop = True
+		Me._cmbPollListChan_12.Visible = True
+		Me._cmbPollListChan_12.Name = "_cmbPollListChan_12"
+		Me._cmbPollListChan_11.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_11.Location = New System.Drawing.Point(20, 236)
+		Me._cmbPollListChan_11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_11.TabIndex = 11
+		Me._cmbPollListChan_11.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_11.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_11.CausesValidation = True
+		Me._cmbPollListChan_11.Enabled = True
+		Me._cmbPollListChan_11.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_11.IntegralHeight = True
+		Me._cmbPollListChan_11.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_11.Sorted = False
+		Me._cmbPollListChan_11.TabStop = True
+		Me._cmbPollListChan_11.Visible = True
+		Me._cmbPollListChan_11.Name = "_cmbPollListChan_11"
+		Me._cmbPollListChan_10.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_10.Location = New System.Drawing.Point(20, 216)
+		Me._cmbPollListChan_10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_10.TabIndex = 10
+		Me._cmbPollListChan_10.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_10.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_10.CausesValidation = True
+		Me._cmbPollListChan_10.Enabled = True
+		Me._cmbPollListChan_10.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_10.IntegralHeight = True
+		Me._cmbPollListChan_10.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_10.Sorted = False
+		Me._cmbPollListChan_10.TabStop = True
+		Me._cmbPollListChan_10.Visible = True
+		Me._cmbPollListChan_10.Name = "_cmbPollListChan_10"
+		Me._cmbPollListChan_9.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_9.Location = New System.Drawing.Point(20, 196)
+		Me._cmbPollListChan_9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_9.TabIndex = 9
+		Me._cmbPollListChan_9.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_9.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_9.CausesValidation = True
+		Me._cmbPollListChan_9.Enabled = True
+		Me._cmbPollListChan_9.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_9.IntegralHeight = True
+		Me._cmbPollListChan_9.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_9.Sorted = False
+		Me._cmbPollListChan_9.TabStop = True
+		Me._cmbPollListChan_9.Visible = True
+		Me._cmbPollListChan_9.Name = "_cmbPollListChan_9"
+		Me._cmbPollListChan_8.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_8.Location = New System.Drawing.Point(20, 176)
+		Me._cmbPollListChan_8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_8.TabIndex = 8
+		Me._cmbPollListChan_8.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_8.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_8.CausesValidation = True
+		Me._cmbPollListChan_8.Enabled = True
+		Me._cmbPollListChan_8.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_8.IntegralHeight = True
+		Me._cmbPollListChan_8.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_8.Sorted = False
+		Me._cmbPollListChan_8.TabStop = True
+		Me._cmbPollListChan_8.Visible = True
+		Me._cmbPollListChan_8.Name = "_cmbPollListChan_8"
+		Me._cmbPollListChan_7.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_7.Location = New System.Drawing.Point(20, 156)
+		Me._cmbPollListChan_7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_7.TabIndex = 7
+		Me._cmbPollListChan_7.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_7.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_7.CausesValidation = True
+		Me._cmbPollListChan_7.Enabled = True
+		Me._cmbPollListChan_7.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_7.IntegralHeight = True
+		Me._cmbPollListChan_7.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_7.Sorted = False
+		Me._cmbPollListChan_7.TabStop = True
+		Me._cmbPollListChan_7.Visible = True
+		Me._cmbPollListChan_7.Name = "_cmbPollListChan_7"
+		Me._cmbPollListChan_6.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_6.Location = New System.Drawing.Point(20, 136)
+		Me._cmbPollListChan_6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_6.TabIndex = 6
+		Me._cmbPollListChan_6.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_6.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_6.CausesValidation = True
+		Me._cmbPollListChan_6.Enabled = True
+		Me._cmbPollListChan_6.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_6.IntegralHeight = True
+		Me._cmbPollListChan_6.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_6.Sorted = False
+		Me._cmbPollListChan_6.TabStop = True
+		Me._cmbPollListChan_6.Visible = True
+		Me._cmbPollListChan_6.Name = "_cmbPollListChan_6"
+		Me._cmbPollListChan_5.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_5.Location = New System.Drawing.Point(20, 116)
+		Me._cmbPollListChan_5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_5.TabIndex = 5
+		Me._cmbPollListChan_5.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_5.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_5.CausesValidation = True
+		Me._cmbPollListChan_5.Enabled = True
+		Me._cmbPollListChan_5.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_5.IntegralHeight = True
+		Me._cmbPollListChan_5.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_5.Sorted = False
+		Me._cmbPollListChan_5.TabStop = True
+		Me._cmbPollListChan_5.Visible = True
+		Me._cmbPollListChan_5.Name = "_cmbPollListChan_5"
+		Me._cmbPollListChan_4.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_4.Location = New System.Drawing.Point(20, 96)
+		Me._cmbPollListChan_4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_4.TabIndex = 4
+		Me._cmbPollListChan_4.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_4.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_4.CausesValidation = True
+		Me._cmbPollListChan_4.Enabled = True
+		Me._cmbPollListChan_4.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_4.IntegralHeight = True
+		Me._cmbPollListChan_4.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_4.Sorted = False
+		Me._cmbPollListChan_4.TabStop = True
+		Me._cmbPollListChan_4.Visible = True
+		Me._cmbPollListChan_4.Name = "_cmbPollListChan_4"
+		Me._cmbPollListChan_3.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_3.Location = New System.Drawing.Point(20, 76)
+		Me._cmbPollListChan_3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_3.TabIndex = 3
+		Me._cmbPollListChan_3.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_3.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_3.CausesValidation = True
+		Me._cmbPollListChan_3.Enabled = True
+		Me._cmbPollListChan_3.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_3.IntegralHeight = True
+		Me._cmbPollListChan_3.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_3.Sorted = False
+		Me._cmbPollListChan_3.TabStop = True
+		Me._cmbPollListChan_3.Visible = True
+		Me._cmbPollListChan_3.Name = "_cmbPollListChan_3"
+		Me._cmbPollListChan_2.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_2.Location = New System.Drawing.Point(20, 56)
+		Me._cmbPollListChan_2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_2.TabIndex = 2
+		Me._cmbPollListChan_2.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_2.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_2.CausesValidation = True
+		Me._cmbPollListChan_2.Enabled = True
+		Me._cmbPollListChan_2.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_2.IntegralHeight = True
+		Me._cmbPollListChan_2.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_2.Sorted = False
+		Me._cmbPollListChan_2.TabStop = True
+		Me._cmbPollListChan_2.Visible = True
+		Me._cmbPollListChan_2.Name = "_cmbPollListChan_2"
+		Me._cmbPollListChan_0.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_0.Location = New System.Drawing.Point(20, 16)
+		Me._cmbPollListChan_0.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_0.TabIndex = 1
+		Me._cmbPollListChan_0.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_0.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_0.CausesValidation = True
+		Me._cmbPollListChan_0.Enabled = True
+		Me._cmbPollListChan_0.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_0.IntegralHeight = True
+		Me._cmbPollListChan_0.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_0.Sorted = False
+		Me._cmbPollListChan_0.TabStop = True
+		Me._cmbPollListChan_0.Visible = True
+		Me._cmbPollListChan_0.Name = "_cmbPollListChan_0"
+		Me._cmbPollListChan_1.Size = New System.Drawing.Size(45, 21)
+		Me._cmbPollListChan_1.Location = New System.Drawing.Point(20, 36)
+		Me._cmbPollListChan_1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me._cmbPollListChan_1.TabIndex = 0
+		Me._cmbPollListChan_1.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._cmbPollListChan_1.BackColor = System.Drawing.SystemColors.Window
+		Me._cmbPollListChan_1.CausesValidation = True
+		Me._cmbPollListChan_1.Enabled = True
+		Me._cmbPollListChan_1.ForeColor = System.Drawing.SystemColors.WindowText
+		Me._cmbPollListChan_1.IntegralHeight = True
+		Me._cmbPollListChan_1.Cursor = System.Windows.Forms.Cursors.Default
+		Me._cmbPollListChan_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._cmbPollListChan_1.Sorted = False
+		Me._cmbPollListChan_1.TabStop = True
+		Me._cmbPollListChan_1.Visible = True
+		Me._cmbPollListChan_1.Name = "_cmbPollListChan_1"
+		Me.Label4.Text = "Volts"
+		Me.Label4.Size = New System.Drawing.Size(23, 13)
+		Me.Label4.Location = New System.Drawing.Point(185, 0)
+		Me.Label4.TabIndex = 68
+		Me.Label4.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label4.TextAlign = System.Drawing.ContentAlignment.TopLeft
+		Me.Label4.BackColor = System.Drawing.SystemColors.Control
+		Me.Label4.Enabled = True
+		Me.Label4.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.Label4.Cursor = System.Windows.Forms.Cursors.Default
+		Me.Label4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Label4.UseMnemonic = True
+		Me.Label4.Visible = True
+		Me.Label4.AutoSize = True
+		Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.Label4.Name = "Label4"
+		Me.lblHexDec.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		Me.lblHexDec.Text = "Raw"
+		Me.lblHexDec.Size = New System.Drawing.Size(23, 13)
+		Me.lblHexDec.Location = New System.Drawing.Point(129, 0)
+		Me.lblHexDec.TabIndex = 67
+		Me.lblHexDec.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.lblHexDec.BackColor = System.Drawing.SystemColors.Control
+		Me.lblHexDec.Enabled = True
+		Me.lblHexDec.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.lblHexDec.Cursor = System.Windows.Forms.Cursors.Default
+		Me.lblHexDec.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.lblHexDec.UseMnemonic = True
+		Me.lblHexDec.Visible = True
+		Me.lblHexDec.AutoSize = True
+		Me.lblHexDec.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.lblHexDec.Name = "lblHexDec"
+		Me.Label3.Text = "Range"
+		Me.Label3.Size = New System.Drawing.Size(32, 13)
+		Me.Label3.Location = New System.Drawing.Point(74, 0)
+		Me.Label3.TabIndex = 49
+		Me.Label3.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label3.TextAlign = System.Drawing.ContentAlignment.TopLeft
+		Me.Label3.BackColor = System.Drawing.SystemColors.Control
+		Me.Label3.Enabled = True
+		Me.Label3.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.Label3.Cursor = System.Windows.Forms.Cursors.Default
+		Me.Label3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Label3.UseMnemonic = True
+		Me.Label3.Visible = True
+		Me.Label3.AutoSize = True
+		Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.Label3.Name = "Label3"
+		Me.Label2.Text = "Channel"
+		Me.Label2.Size = New System.Drawing.Size(39, 13)
+		Me.Label2.Location = New System.Drawing.Point(23, 0)
+		Me.Label2.TabIndex = 48
+		Me.Label2.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopLeft
+		Me.Label2.BackColor = System.Drawing.SystemColors.Control
+		Me.Label2.Enabled = True
+		Me.Label2.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.Label2.Cursor = System.Windows.Forms.Cursors.Default
+		Me.Label2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Label2.UseMnemonic = True
+		Me.Label2.Visible = True
+		Me.Label2.AutoSize = True
+		Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me.Label2.Name = "Label2"
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_15, CType(15, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_14, CType(14, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_13, CType(13, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_12, CType(12, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_11, CType(11, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_10, CType(10, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_9, CType(9, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_8, CType(8, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_7, CType(7, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_6, CType(6, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_5, CType(5, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_4, CType(4, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_3, CType(3, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_2, CType(2, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_0, CType(0, Short))
+		Me.cmbPollListChan.SetIndex(_cmbPollListChan_1, CType(1, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_15, CType(15, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_14, CType(14, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_13, CType(13, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_12, CType(12, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_11, CType(11, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_10, CType(10, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_9, CType(9, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_8, CType(8, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_7, CType(7, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_6, CType(6, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_5, CType(5, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_4, CType(4, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_3, CType(3, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_2, CType(2, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_1, CType(1, Short))
+		Me.cmbPollListRange.SetIndex(_cmbPollListRange_0, CType(0, Short))
+		Me.optLast.SetIndex(_optLast_15, CType(15, Short))
+		Me.optLast.SetIndex(_optLast_14, CType(14, Short))
+		Me.optLast.SetIndex(_optLast_13, CType(13, Short))
+		Me.optLast.SetIndex(_optLast_12, CType(12, Short))
+		Me.optLast.SetIndex(_optLast_11, CType(11, Short))
+		Me.optLast.SetIndex(_optLast_10, CType(10, Short))
+		Me.optLast.SetIndex(_optLast_9, CType(9, Short))
+		Me.optLast.SetIndex(_optLast_8, CType(8, Short))
+		Me.optLast.SetIndex(_optLast_7, CType(7, Short))
+		Me.optLast.SetIndex(_optLast_6, CType(6, Short))
+		Me.optLast.SetIndex(_optLast_5, CType(5, Short))
+		Me.optLast.SetIndex(_optLast_4, CType(4, Short))
+		Me.optLast.SetIndex(_optLast_3, CType(3, Short))
+		Me.optLast.SetIndex(_optLast_2, CType(2, Short))
+		Me.optLast.SetIndex(_optLast_1, CType(1, Short))
+		Me.optLast.SetIndex(_optLast_0, CType(0, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_15, CType(15, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_14, CType(14, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_13, CType(13, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_12, CType(12, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_11, CType(11, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_10, CType(10, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_9, CType(9, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_8, CType(8, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_7, CType(7, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_6, CType(6, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_5, CType(5, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_4, CType(4, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_3, CType(3, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_2, CType(2, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_1, CType(1, Short))
+		Me.txtADCResult.SetIndex(_txtADCResult_0, CType(0, Short))
+		Me.txtVolts.SetIndex(_txtVolts_15, CType(15, Short))
+		Me.txtVolts.SetIndex(_txtVolts_14, CType(14, Short))
+		Me.txtVolts.SetIndex(_txtVolts_13, CType(13, Short))
+		Me.txtVolts.SetIndex(_txtVolts_12, CType(12, Short))
+		Me.txtVolts.SetIndex(_txtVolts_11, CType(11, Short))
+		Me.txtVolts.SetIndex(_txtVolts_10, CType(10, Short))
+		Me.txtVolts.SetIndex(_txtVolts_9, CType(9, Short))
+		Me.txtVolts.SetIndex(_txtVolts_8, CType(8, Short))
+		Me.txtVolts.SetIndex(_txtVolts_7, CType(7, Short))
+		Me.txtVolts.SetIndex(_txtVolts_6, CType(6, Short))
+		Me.txtVolts.SetIndex(_txtVolts_5, CType(5, Short))
+		Me.txtVolts.SetIndex(_txtVolts_4, CType(4, Short))
+		Me.txtVolts.SetIndex(_txtVolts_3, CType(3, Short))
+		Me.txtVolts.SetIndex(_txtVolts_2, CType(2, Short))
+		Me.txtVolts.SetIndex(_txtVolts_1, CType(1, Short))
+		Me.txtVolts.SetIndex(_txtVolts_0, CType(0, Short))
+		CType(Me.txtVolts, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtADCResult, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.optLast, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.cmbPollListRange, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.cmbPollListChan, System.ComponentModel.ISupportInitialize).EndInit()
+		Me.Controls.Add(Frame1)
+		Me.Controls.Add(_txtVolts_15)
+		Me.Controls.Add(_txtVolts_14)
+		Me.Controls.Add(_txtVolts_13)
+		Me.Controls.Add(_txtVolts_12)
+		Me.Controls.Add(_txtVolts_11)
+		Me.Controls.Add(_txtVolts_10)
+		Me.Controls.Add(_txtVolts_9)
+		Me.Controls.Add(_txtVolts_8)
+		Me.Controls.Add(_txtVolts_7)
+		Me.Controls.Add(_txtVolts_6)
+		Me.Controls.Add(_txtVolts_5)
+		Me.Controls.Add(_txtVolts_4)
+		Me.Controls.Add(_txtVolts_3)
+		Me.Controls.Add(_txtVolts_2)
+		Me.Controls.Add(_txtVolts_1)
+		Me.Controls.Add(_txtVolts_0)
+		Me.Controls.Add(_txtADCResult_15)
+		Me.Controls.Add(_txtADCResult_14)
+		Me.Controls.Add(_txtADCResult_13)
+		Me.Controls.Add(_txtADCResult_12)
+		Me.Controls.Add(_txtADCResult_11)
+		Me.Controls.Add(_txtADCResult_10)
+		Me.Controls.Add(_txtADCResult_9)
+		Me.Controls.Add(_txtADCResult_8)
+		Me.Controls.Add(_txtADCResult_7)
+		Me.Controls.Add(_txtADCResult_6)
+		Me.Controls.Add(_txtADCResult_5)
+		Me.Controls.Add(_txtADCResult_4)
+		Me.Controls.Add(_txtADCResult_3)
+		Me.Controls.Add(_txtADCResult_2)
+		Me.Controls.Add(_txtADCResult_1)
+		Me.Controls.Add(_txtADCResult_0)
+		Me.Controls.Add(_cmbPollListRange_15)
+		Me.Controls.Add(_cmbPollListChan_15)
+		Me.Controls.Add(_optLast_15)
+		Me.Controls.Add(_optLast_14)
+		Me.Controls.Add(_optLast_13)
+		Me.Controls.Add(_optLast_12)
+		Me.Controls.Add(_optLast_11)
+		Me.Controls.Add(_optLast_10)
+		Me.Controls.Add(_optLast_9)
+		Me.Controls.Add(_optLast_8)
+		Me.Controls.Add(_optLast_7)
+		Me.Controls.Add(_optLast_6)
+		Me.Controls.Add(_optLast_5)
+		Me.Controls.Add(_optLast_4)
+		Me.Controls.Add(_optLast_3)
+		Me.Controls.Add(_optLast_2)
+		Me.Controls.Add(_optLast_1)
+		Me.Controls.Add(_optLast_0)
+		Me.Controls.Add(_cmbPollListRange_14)
+		Me.Controls.Add(_cmbPollListRange_13)
+		Me.Controls.Add(_cmbPollListRange_12)
+		Me.Controls.Add(_cmbPollListRange_11)
+		Me.Controls.Add(_cmbPollListRange_10)
+		Me.Controls.Add(_cmbPollListRange_9)
+		Me.Controls.Add(_cmbPollListRange_8)
+		Me.Controls.Add(_cmbPollListRange_7)
+		Me.Controls.Add(_cmbPollListRange_6)
+		Me.Controls.Add(_cmbPollListRange_5)
+		Me.Controls.Add(_cmbPollListRange_4)
+		Me.Controls.Add(_cmbPollListRange_3)
+		Me.Controls.Add(_cmbPollListRange_2)
+		Me.Controls.Add(_cmbPollListRange_1)
+		Me.Controls.Add(_cmbPollListRange_0)
+		Me.Controls.Add(_cmbPollListChan_14)
+		Me.Controls.Add(_cmbPollListChan_13)
+		Me.Controls.Add(_cmbPollListChan_12)
+		Me.Controls.Add(_cmbPollListChan_11)
+		Me.Controls.Add(_cmbPollListChan_10)
+		Me.Controls.Add(_cmbPollListChan_9)
+		Me.Controls.Add(_cmbPollListChan_8)
+		Me.Controls.Add(_cmbPollListChan_7)
+		Me.Controls.Add(_cmbPollListChan_6)
+		Me.Controls.Add(_cmbPollListChan_5)
+		Me.Controls.Add(_cmbPollListChan_4)
+		Me.Controls.Add(_cmbPollListChan_3)
+		Me.Controls.Add(_cmbPollListChan_2)
+		Me.Controls.Add(_cmbPollListChan_0)
+		Me.Controls.Add(_cmbPollListChan_1)
+		Me.Controls.Add(Label4)
+		Me.Controls.Add(lblHexDec)
+		Me.Controls.Add(Label3)
+		Me.Controls.Add(Label2)
+		Frame1.Controls.Add(ScrSampleCounts)
+		Frame1.Controls.Add(LblSampleCounts)
+		Frame1.ResumeLayout(False)
+		Me.ResumeLayout(False)
+		Me.PerformLayout()
+	End Sub
+#End Region 
+End Class

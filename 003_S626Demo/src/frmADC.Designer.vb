@@ -1,0 +1,52 @@
+Partial Class frmADC
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents _optLast_8 As System.Windows.Forms.RadioButton
+    Public WithEvents _optLast_7 As System.Windows.Forms.RadioButton
+    Public WithEvents _optLast_6 As System.Windows.Forms.RadioButton
+    Public WithEvents _optLast_5 As System.Windows.Forms.RadioButton
+    Public WithEvents _optLast_4 As System.Windows.Forms.RadioButton
+    Public WithEvents _optLast_3 As System.Windows.Forms.RadioButton
+    Public WithEvents _optLast_2 As System.Windows.Forms.RadioButton
+    Public WithEvents _optLast_1 As System.Windows.Forms.RadioButton
+    Public WithEvents _optLast_0 As System.Windows.Forms.RadioButton
+    Public WithEvents _cmbPollListRange_14 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_13 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_12 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_11 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_10 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_9 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_8 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_7 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_6 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_5 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_4 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_3 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_2 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_1 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListRange_0 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_14 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_13 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_12 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_11 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_10 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_9 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_8 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_7 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_6 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_5 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_4 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_3 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_2 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_0 As System.Windows.Forms.ComboBox
+    Public WithEvents _cmbPollListChan_1 As System.Windows.Forms.ComboBox
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents lblHexDec As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents cmbPollListChan As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cmbPollListRange As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents optLast As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents txtADCResult As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txtVolts As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+End Class
