@@ -3,7 +3,7 @@ namespace AxS626Lib
     using System.Runtime.InteropServices;
     using System;
     using System.ComponentModel;
-    using AxHost = System.Windows.Forms.AxHost;
+    using AxHost = Stubs.AxHost;
     
     
     /// <summary>

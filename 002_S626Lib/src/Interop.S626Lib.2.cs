@@ -14,6 +14,112 @@ namespace S626Lib {
     [ComSourceInterfacesAttribute("S626Lib._DS626Events\0\0")]
     public class S626Class : _DS626, S626, _DS626Events_Event {
 
+        [DispIdAttribute(1)]
+        public virtual extern short InterruptEnable {
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(1)]
+            get;
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(1)]
+            set;
+        }
+
+        [DispIdAttribute(2)]
+        public virtual extern bool WatchdogTimedOut {
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(2)]
+            get;
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(2)]
+            set;
+        }
+
+        [DispIdAttribute(3)]
+        public virtual extern bool WatchdogEnable {
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(3)]
+            get;
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(3)]
+            set;
+        }
+
+        [DispIdAttribute(4)]
+        public virtual extern WDOG_INTERVAL WatchdogPeriod {
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(4)]
+            get;
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(4)]
+            set;
+        }
+
+        [DispIdAttribute(5)]
+        public virtual extern bool BackupEnable {
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(5)]
+            get;
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(5)]
+            set;
+        }
+
+        [DispIdAttribute(6)]
+        public virtual extern bool ChargeEnable {
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(6)]
+            get;
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(6)]
+            set;
+        }
+
+        [DispIdAttribute(7)]
+        public virtual extern short PCISlot {
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(7)]
+            get;
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(7)]
+            set;
+        }
+
+        [DispIdAttribute(8)]
+        public virtual extern short PCIBus {
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(8)]
+            get;
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(8)]
+            set;
+        }
+
+        [DispIdAttribute(9)]
+        public virtual extern bool BoardOpen {
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(9)]
+            get;
+            [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+            [DispIdAttribute(9)]
+            set;
+        }
+
+        [SpecialNameAttribute()]
+        [DispIdAttribute(25)]
+        [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern short get_DIOEdge(DIOEXTGROUP_ENUM Group);
+
+        [SpecialNameAttribute()]
+        [DispIdAttribute(25)]
+        [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void set_DIOEdge(DIOEXTGROUP_ENUM Group, short p1);
+
+        public virtual extern event _DS626Events_DIOEdgeCaptureEventHandler DIOEdgeCapture;
+
+        public virtual extern event _DS626Events_OverflowCaptureEventHandler OverflowCapture;
+
+        public virtual extern event _DS626Events_IndexCaptureEventHandler IndexCapture;
+
         [DispIdAttribute(10)]
         [MethodImplAttribute(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern int GetErrors();

@@ -15,6 +15,102 @@ namespace S626Lib {
   [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable)]
   public interface _DS626 {
     /// <summary>
+    /// Board-wide properties, each a get/set pair on one DispId.
+    /// </summary>
+    [DispId(1)]
+    short InterruptEnable {
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(1)]
+      get;
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(1)]
+      set;
+    }
+    [DispId(2)]
+    bool WatchdogTimedOut {
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(2)]
+      get;
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(2)]
+      set;
+    }
+    [DispId(3)]
+    bool WatchdogEnable {
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(3)]
+      get;
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(3)]
+      set;
+    }
+    [DispId(4)]
+    WDOG_INTERVAL WatchdogPeriod {
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(4)]
+      get;
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(4)]
+      set;
+    }
+    [DispId(5)]
+    bool BackupEnable {
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(5)]
+      get;
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(5)]
+      set;
+    }
+    [DispId(6)]
+    bool ChargeEnable {
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(6)]
+      get;
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(6)]
+      set;
+    }
+    [DispId(7)]
+    short PCISlot {
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(7)]
+      get;
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(7)]
+      set;
+    }
+    [DispId(8)]
+    short PCIBus {
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(8)]
+      get;
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(8)]
+      set;
+    }
+    [DispId(9)]
+    bool BoardOpen {
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(9)]
+      get;
+      [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+      [DispId(9)]
+      set;
+    }
+    /// <summary>
+    /// Group-wide edge selection, a 16-bit mask of a group's channels; the getter and setter share
+    /// DispId 25.
+    /// </summary>
+    [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+    [SpecialName]
+    [DispId(25)]
+    short get_DIOEdge(DIOEXTGROUP_ENUM Group);
+    [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+    [SpecialName]
+    [DispId(25)]
+    void set_DIOEdge(DIOEXTGROUP_ENUM Group, short p1);
+    /// <summary>
     /// PreserveSig means no HRESULT is turned into an exception by this declaration. The int comes
     /// back as the method's own return value.
     /// </summary>
