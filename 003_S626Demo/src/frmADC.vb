@@ -109,4 +109,84 @@ Partial Friend Class frmADC
 	End Sub
 #End Region
 
+	Private Sub frmADC_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		Dim Slot As Short
+		Dim Chan As Short
+		Dim Entry As Short
+
+		' Set while the controls are filled from the board.
+		InitMode = True
+		LastSlot = 15
+		For Slot = 15 To 0 Step -1
+			For Chan = 0 To 15
+				cmbPollListChan(Slot).Items.Add(VB6.Format(Chan))
+			Next Chan
+			cmbPollListRange(Slot).Items.Add("±10V")
+			cmbPollListRange(Slot).Items.Add("±5V")
+			Entry = bd.get_ADCPollList(Slot)
+			cmbPollListChan(Slot).SelectedIndex = Entry And &HF
+			cmbPollListRange(Slot).SelectedIndex = (Entry And &H10) \ &H10
+			' The first slot that ends the list is the last one converted.
+			If Entry And EOPL Then LastSlot = Slot
+		Next Slot
+		optLast(LastSlot).Checked = True
+		AvgCounts = ScrSampleCounts.Value
+		LblSampleCounts.Text = VB6.Format(AvgCounts)
+		InitMode = False
+	End Sub
+
+	Private Sub frmADC_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+		frmMain.mnuADC.Checked = False
+	End Sub
+
+	Private Sub ScrSampleCounts_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles ScrSampleCounts.Scroll
+		Select Case eventArgs.Type
+			Case System.Windows.Forms.ScrollEventType.ThumbTrack, System.Windows.Forms.ScrollEventType.EndScroll
+				AvgCounts = eventArgs.NewValue
+				LblSampleCounts.Text = VB6.Format(AvgCounts)
+		End Select
+	End Sub
+
+	Private Sub optLast_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optLast.CheckedChanged
+		' Only the button being set counts; Load sets LastSlot itself.
+		If eventSender.Checked And Not InitMode Then LastSlot = optLast.GetIndex(eventSender)
+	End Sub
+
+	''' <summary>
+	''' Writes the poll list, converts it AvgCounts times and shows each slot's average up to
+	''' LastSlot, raw and in volts for the slot's range; slots past LastSlot show nothing.
+	''' </summary>
+	Public Sub FormUpdate()
+		Dim Slot As Short
+		Dim Count As Short
+		Dim Avg As Integer
+		Dim Entry As Short
+
+		For Slot = 0 To 15
+			Entry = cmbPollListChan(Slot).SelectedIndex Or (cmbPollListRange(Slot).SelectedIndex * &H10)
+			If Slot = LastSlot Then Entry = Entry Or EOPL
+			bd.set_ADCPollList(Slot, Entry)
+			AccData(Slot) = 0
+		Next Slot
+
+		For Count = 1 To AvgCounts
+			bd.ADCExecutePollList(ADCData(0))
+			For Slot = 0 To LastSlot
+				AccData(Slot) = AccData(Slot) + ADCData(Slot)
+			Next Slot
+		Next Count
+
+		For Slot = 0 To 15
+			If Slot <= LastSlot Then
+				Avg = CInt(AccData(Slot) / AvgCounts)
+				txtADCResult(Slot).Text = StrDec(Avg, 6)
+				' Range 0 is ±10 V and range 1 is ±5 V; ±32767 is full scale.
+				txtVolts(Slot).Text = VB6.Format(Avg / 32767 * IIf(cmbPollListRange(Slot).SelectedIndex = 1, 5, 10), "#0.00000")
+			Else
+				txtADCResult(Slot).Text = ""
+				txtVolts(Slot).Text = ""
+			End If
+		Next Slot
+	End Sub
+
 End Class

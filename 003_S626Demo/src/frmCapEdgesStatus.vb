@@ -44,7 +44,7 @@ Friend Class frmCapEdgesStatus
 		For i = 0 To 39
 			' Only bit 0 of each status is kept, so a box becomes Unchecked (0) or Checked (1),
 			' never the Indeterminate state it starts in.
-			chkDIN(i).CheckState = bd.DIOChanCapStatus(i) And 1
+			chkDIN(i).CheckState = bd.get_DIOChanCapStatus(i) And 1
 		Next i
 
 		InitMode = False

@@ -24,7 +24,7 @@ Friend Class frmDioCapEn
 	Private Sub chkEdg_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkEdg.CheckStateChanged
 		Dim Index As Short = chkEdg.GetIndex(eventSender)
 		' Indeterminate counts as enabled.
-		If Not InitMode Then bd.DIOChanCapEnable(Index) = (chkEdg(Index).CheckState <> System.Windows.Forms.CheckState.Unchecked)
+		If Not InitMode Then bd.set_DIOChanCapEnable(Index, (chkEdg(Index).CheckState <> System.Windows.Forms.CheckState.Unchecked))
 		
 	End Sub
 	
@@ -39,7 +39,7 @@ Friend Class frmDioCapEn
 		For i = 0 To 39
 			' Only bit 0 is kept, so -1 or 1 becomes Checked and 0 becomes Unchecked, replacing
 			' the Indeterminate state set at design time.
-			chkEdg(i).CheckState = bd.DIOChanCapEnable(i) And 1
+			chkEdg(i).CheckState = bd.get_DIOChanCapEnable(i) And 1
 		Next 
 		InitMode = False
 	End Sub

@@ -17,7 +17,7 @@ Friend Class frmDioFunction
         For Index = 0 To 5
             ' VB True is -1, so negating it gives 1 (Checked) for any nonzero mode and 0
             ' otherwise.
-            ChkDio(Index).CheckState = -CShort(bd.DIOMode(Index) <> 0)
+            ChkDio(Index).CheckState = -CShort(bd.get_DIOMode(Index) <> 0)
         Next 
         InitMode = False
 
@@ -34,7 +34,7 @@ Friend Class frmDioFunction
 
         If InitMode = True Then Exit Sub
         ' Any state other than Unchecked stores 1.
-        bd.DIOMode(Index) = -CShort(ChkDio(Index).CheckState <> 0)
+        bd.set_DIOMode(Index, -CShort(ChkDio(Index).CheckState <> 0))
 
     End Sub
 End Class

@@ -8,7 +8,7 @@ Friend Class frmDioIntEn
         ' Skipped while FormUpdate loads the boxes; otherwise each load would write the values
         ' just read straight back to the board.
         If Not InitMode Then
-            bd.DIOChanIntEnable(Index) = Not (chkEdg(Index).CheckState = 0)
+            bd.set_DIOChanIntEnable(Index, Not (chkEdg(Index).CheckState = 0))
         End If
     End Sub
 
@@ -26,7 +26,7 @@ Friend Class frmDioIntEn
         Dim I As Short
         For I = 0 To 39
             ' And 1 limits the value to 0 or 1, which is Unchecked or Checked.
-            chkEdg(I).CheckState = bd.DIOChanIntEnable(I) And 1
+            chkEdg(I).CheckState = bd.get_DIOChanIntEnable(I) And 1
         Next I
         InitMode = False
     End Sub

@@ -15,7 +15,7 @@ Friend Class frmDout
 		Dim index As Short = chkDOut.GetIndex(eventSender)
 		' FormUpdate setting CheckState fires this handler too; InitMode keeps those board reads
 		' from being written straight back to the board.
-		If Not InitMode Then bd.DIOWriteChan(index) = CShort(chkDOut(index).CheckState)
+		If Not InitMode Then bd.set_DIOWriteChan(index, CShort(chkDOut(index).CheckState))
 	End Sub
 	
 	Public Sub FormUpdate()		
@@ -24,7 +24,7 @@ Friend Class frmDout
 		InitMode = True ' ignore checkbox changes while initializing the form
 		' Bounds match the 48 checkbox indices, 0 to 47.
 		For i = 0 To 47
-			chkDOut(i).CheckState = CShort(bd.DIOWriteChan(i))
+			chkDOut(i).CheckState = CShort(bd.get_DIOWriteChan(i))
 		Next i
 		InitMode = False
 	End Sub

@@ -24,7 +24,7 @@ Friend Class frmEdgSelection
 		' back to the board.
 		InitMode = True
 		For chan = 0 To 39
-		  chkEdg(chan).CheckState = -CDbl(bd.DIOChanEdge(chan))
+		  chkEdg(chan).CheckState = -CDbl(bd.get_DIOChanEdge(chan))
 		Next chan
 		InitMode = False
 		
@@ -34,7 +34,7 @@ Friend Class frmEdgSelection
 		Dim Index As Short = chkEdg.GetIndex(eventSender)
 
 		If Not InitMode Then
-        bd.DIOChanEdge(Index) = chkEdg(Index).CheckState
+        bd.set_DIOChanEdge(Index, chkEdg(Index).CheckState)
         End If
 		
 	End Sub

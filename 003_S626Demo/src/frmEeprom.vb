@@ -13,7 +13,7 @@ Friend Class frmEeprom
 
 		'Update data display
 
-		ScrData.Value = bd.EEPROM(ScrAdrs.Value)
+		ScrData.Value = bd.get_EEPROM(ScrAdrs.Value)
 
 		'Update function display
 
@@ -69,7 +69,7 @@ Friend Class frmEeprom
 
 	Private Sub BtnWrite_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BtnWrite.Click
 		' No address check here; this relies on the button being disabled for addresses 0 to 3.
-		bd.EEPROM(ScrAdrs.Value) = ScrData.Value
+		bd.set_EEPROM(ScrAdrs.Value, ScrData.Value)
 	End Sub
 
 	Private Sub frmEeprom_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

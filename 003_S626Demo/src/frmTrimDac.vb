@@ -19,17 +19,6 @@ Friend Class frmTrimDac
         Dim Function_Renamed As String
 		Dim ScrVal As Short
 
-        'Init flag
-        InitMode = True
-		' InitMode stays set until the slider is loaded, so ChangeData does not write the value
-		' just read back to the board.
-		ScrVal = bd.TrimDacSetpoint(ScrAdrs.Value)
-
-		' Abs keeps a negative setpoint inside the slider's 0 to 255 range. A value above 255
-		' would still make the assignment throw.
-		ScrData.Value = System.Math.Abs(ScrVal)
-        InitMode = False
-
         Function_Renamed = ""
         ' The logical index 0 to 10 matches the ScrAdrs range. Physical addresses follow a
         ' different order.
@@ -68,6 +57,16 @@ Friend Class frmTrimDac
                 PhysAdrs = 5
                 Function_Renamed = "DAC3 gain"
         End Select
+        'Init flag
+        InitMode = True
+		' InitMode stays set until the slider is loaded, so ChangeData does not write the value
+		' just read back to the board.
+		ScrVal = bd.get_TrimDacSetpoint(PhysAdrs)
+
+		' Abs keeps a negative setpoint inside the slider's 0 to 255 range. A value above 255
+		' would still make the assignment throw.
+		ScrData.Value = System.Math.Abs(ScrVal)
+        InitMode = False
         LblLogicalAdrs.Text = VB6.Format(ScrAdrs.Value, "")
         LblPhysicalAdrs.Text = VB6.Format(PhysAdrs, "")
         LblFunction.Text = Function_Renamed
@@ -101,7 +100,7 @@ Friend Class frmTrimDac
         End Select
         ' Saves the slider value, not a fresh read from the board. The addresses run 64-66 for the
         ' ADC, 80-83 for DAC offsets and 96-99 for DAC gains.
-        bd.EEPROM(E2Adrs) = ScrData.Value
+        bd.set_EEPROM(E2Adrs, ScrData.Value)
     End Sub
     Private Sub ScrAdrs_Change(ByVal newScrollValue As Integer)
         SelectAdrs()
@@ -121,7 +120,7 @@ Friend Class frmTrimDac
 			Dim val1 As Short = CShort(LblPhysicalAdrs.Text)
 			Dim val2 As Short = ScrData.Value
 
-			bd.TrimDacSetpoint(val1) = val2
+			bd.set_TrimDacSetpoint(val1, val2)
 
 		End If
     End Sub

@@ -29,6 +29,15 @@ Friend Class frmWatchdog
 		End If
 	End Sub
 	
+	''' <summary>
+	''' Added as the Load handler by the constructor: the check box and the period buttons show the
+	''' board's watchdog settings.
+	''' </summary>
+	Private Sub frmWatchdog_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		chkEnable.CheckState = Math.Abs(CInt(S626Demo.bd.WatchdogEnable))
+		optPeriod(S626Demo.bd.WatchdogPeriod).Checked = True
+	End Sub
+	
 	Public Sub FormUpdate()
         ' Abs turns -1 into 1 (Checked); 0 stays Unchecked.
         chkTimedOut.CheckState = Math.Abs(CInt(S626Demo.bd.WatchdogTimedOut))
