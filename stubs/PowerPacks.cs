@@ -44,6 +44,13 @@ namespace Microsoft.VisualBasic.PowerPacks
             SendToBack();
         }
 
+        protected override void OnHandleCreated(System.EventArgs e)
+        {
+            base.OnHandleCreated(e);
+            // A designer that resumes its layout without performing it leaves the docking undone.
+            Bounds = Parent.DisplayRectangle;
+        }
+
         protected override void OnPaint(PaintEventArgs e)
         {
             base.OnPaint(e);
