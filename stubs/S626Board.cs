@@ -38,6 +38,7 @@ namespace Stubs
 
         private readonly short[] pollList = new short[16];
         private readonly short[] started = new short[16];
+        private int startedCount;
         private readonly short[] dac = new short[4];
         private readonly short[] trimDac = new short[12];
         private readonly byte[] eeprom = new byte[128];
@@ -332,15 +333,13 @@ namespace Stubs
         public void ADCStart()
         {
             Update();
-            Convert(started);
+            startedCount = Convert(started);
         }
 
         public void ADCWaitDone(ref short DataBuf)
         {
             Update();
-            int count = 0;
-            while (count < 16 && (pollList[count++] & 0x80) == 0) { }
-            CopyOut(started, count, ref DataBuf);
+            CopyOut(started, startedCount, ref DataBuf);
         }
 
         public short get_EEPROM(short Address) { Update(); return eeprom[Address]; }
