@@ -179,7 +179,7 @@ Partial Friend Class frmADC
 		For Slot = 0 To 15
 			If Slot <= LastSlot Then
 				Avg = CInt(AccData(Slot) / AvgCounts)
-				txtADCResult(Slot).Text = StrDec(Avg, 6)
+				txtADCResult(Slot).Text = VB6.Format(Avg)
 				' Range 0 is ±10 V and range 1 is ±5 V; ±32767 is full scale.
 				txtVolts(Slot).Text = VB6.Format(Avg / 32767 * IIf(cmbPollListRange(Slot).SelectedIndex = 1, 5, 10), "#0.00000")
 			Else
