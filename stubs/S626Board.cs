@@ -378,6 +378,7 @@ namespace Stubs
         public void WatchdogReset()
         {
             Update();
+            watchdogTimedOut = false;
             watchdogStart = Now;
         }
 

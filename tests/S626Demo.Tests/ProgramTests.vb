@@ -191,6 +191,9 @@ Public Class ProgramTests
                       Thread.Sleep(200)
                       dog.FormUpdate()
                       Assert.Equal(CheckState.Checked, dog.chkTimedOut.CheckState)
+                      dog.cmdWatchdogClear.PerformClick()
+                      Tick(main.Timer1)
+                      Assert.Equal(CheckState.Unchecked, dog.chkTimedOut.CheckState)
                   End Sub)
     End Sub
 
