@@ -14,6 +14,7 @@ Friend Class frmEeprom
 		'Update data display
 
 		ScrData.Value = bd.get_EEPROM(ScrAdrs.Value)
+		ChangeData()
 
 		'Update function display
 

@@ -66,6 +66,7 @@ Friend Class frmTrimDac
 		' Abs keeps a negative setpoint inside the slider's 0 to 255 range. A value above 255
 		' would still make the assignment throw.
 		ScrData.Value = System.Math.Abs(ScrVal)
+		ChangeData()
         InitMode = False
         LblLogicalAdrs.Text = VB6.Format(ScrAdrs.Value, "")
         LblPhysicalAdrs.Text = VB6.Format(PhysAdrs, "")
