@@ -16,6 +16,8 @@ namespace Stubs
         protected AxHost(string clsid)
         {
             this.clsid = new Guid(clsid);
+            // The board's control is invisible at run time, and the real host hides such a control.
+            Visible = false;
         }
 
         /// <summary>Kept as the designer assigns it; the stand-in control has no saved state.</summary>
