@@ -21,8 +21,8 @@ Friend Class frmCounter
 	End Sub
 
 	Private Sub frmCounter_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-		' Closed from its title bar rather than its menu item: clear the tick, and a fresh window
-		' takes this one's place, as mnuCounters_Click does.
+		' Closed from its title bar, or by the board closing, rather than by its menu item: clear the
+		' tick, and a fresh window takes this one's place, as mnuCounters_Click does.
 		If frmMain.mnuCounters(nCounter).Checked Then
 			frmMain.mnuCounters(nCounter).Checked = False
 			frmCounters(nCounter) = New frmCounter

@@ -42,7 +42,7 @@ Friend Class frmMain
         If Enable = False Then CloseAllForms()
     End Sub
 
-    Private Sub ChildClose(ByRef m As System.Windows.Forms.ToolStripMenuItem, ByRef f As System.Windows.Forms.Form)
+    Private Sub ChildClose(ByRef m As System.Windows.Forms.ToolStripMenuItem, ByVal f As System.Windows.Forms.Form)
         If m.Checked Then f.Close()
     End Sub
 

@@ -176,6 +176,13 @@ Public Class ProgramTests
                       counter.FormUpdate()
                       Assert.Equal(CheckState.Checked, counter.chkOverflowInterrupt.CheckState)
                       Assert.Equal((before + 2).ToString(), counter.txtNoOfInterrupts.Text)
+
+                      ' Closing the board closes the window; once it is open again, the menu shows a new one.
+                      main.ChkIsOpen.CheckState = CheckState.Unchecked
+                      main.ChkIsOpen.CheckState = CheckState.Checked
+                      main.mnuCounters(1).PerformClick()
+                      Assert.False(frmCounters(1).IsDisposed)
+                      Assert.True(frmCounters(1).Visible)
                   End Sub)
     End Sub
 
