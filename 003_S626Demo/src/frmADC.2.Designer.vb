@@ -110,7 +110,7 @@ Partial Class frmADC
 		Me.ClientSize = New System.Drawing.Size(237, 395)
 		Me.Location = New System.Drawing.Point(508, 267)
 		Me.MaximizeBox = False
-		Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultLocation
 		Me.MinimizeBox = False
 		Me.ShowInTaskbar = False
 		Me.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -530,7 +530,7 @@ Partial Class frmDAC
         Me.Name = "frmDAC"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultLocation
         Me.Text = "DAC"
         CType(Me.Label, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cmdZero, System.ComponentModel.ISupportInitialize).EndInit()

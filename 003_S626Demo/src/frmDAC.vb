@@ -62,6 +62,7 @@ Friend Class frmDAC
 	
 	Private Sub hscrDac_Scroll_Renamed(ByRef Index As Short, ByVal newScrollValue As Integer)
 		If InitMode Then Exit Sub
+		hscrDac(Index).Value = newScrollValue
 		SetDac(Index)
 	End Sub
 

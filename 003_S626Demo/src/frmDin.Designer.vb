@@ -185,7 +185,7 @@ Partial Class frmDin
 		Me.ClientSize = New System.Drawing.Size(789, 45)
 		Me.Location = New System.Drawing.Point(6, 592)
 		Me.MaximizeBox = False
-		Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultLocation
 		Me.MinimizeBox = False
 		Me.ShowInTaskbar = False
 		Me.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -157,7 +157,7 @@ Partial Class frmDioCapEn
 		Me.ClientSize = New System.Drawing.Size(661, 45)
 		Me.Location = New System.Drawing.Point(251, 139)
 		Me.MaximizeBox = False
-		Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultLocation
 		Me.MinimizeBox = False
 		Me.ShowInTaskbar = False
 		Me.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

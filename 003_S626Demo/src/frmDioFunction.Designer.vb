@@ -54,7 +54,7 @@ Partial Class frmDioFunction
         Me.ClientSize = New System.Drawing.Size(167, 173)
         Me.Location = New System.Drawing.Point(3, 22)
         Me.MaximizeBox = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultLocation
         Me.MinimizeBox = False
         Me.ShowInTaskbar = False
         Me.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

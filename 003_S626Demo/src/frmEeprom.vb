@@ -86,6 +86,7 @@ Friend Class frmEeprom
         SelectAdrs()
     End Sub
     Private Sub ScrAdrs_Scroll_Renamed(ByVal newScrollValue As Integer)
+        ScrAdrs.Value = newScrollValue
         SelectAdrs()
     End Sub
     Private Sub ChangeData()
@@ -97,6 +98,7 @@ Friend Class frmEeprom
         ChangeData()
     End Sub
     Private Sub ScrData_Scroll_Renamed(ByVal newScrollValue As Integer)
+        ScrData.Value = newScrollValue
         ChangeData()
     End Sub
 

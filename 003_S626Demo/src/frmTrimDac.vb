@@ -107,6 +107,7 @@ Friend Class frmTrimDac
         SelectAdrs()
     End Sub
     Private Sub ScrAdrs_Scroll_Renamed(ByVal newScrollValue As Integer)
+        ScrAdrs.Value = newScrollValue
         SelectAdrs()
     End Sub
     Private Sub ChangeData()
@@ -129,6 +130,7 @@ Friend Class frmTrimDac
         ChangeData()
     End Sub
     Private Sub ScrData_Scroll_Renamed(ByVal newScrollValue As Integer)
+        ScrData.Value = newScrollValue
         ChangeData()
     End Sub
 

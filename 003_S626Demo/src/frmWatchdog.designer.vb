@@ -192,7 +192,7 @@
         Me.Name = "frmWatchdog"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultLocation
         Me.Text = "Watchdog"
         Me.Frame1.ResumeLayout(False)
         CType(Me.optPeriod, System.ComponentModel.ISupportInitialize).EndInit()
