@@ -38,7 +38,7 @@ Public NotInheritable Class AboutBox1
         Me.Close()
     End Sub
 
-    Private Sub LabelCompanyName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelDLLVersion.Click
+    Private Sub LabelDLLVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelDLLVersion.Click
 
     End Sub
 

@@ -60,7 +60,7 @@ Friend Class frmDAC
 	End Sub
 	
 	
-	Private Sub hscrDac_Scroll_Renamed(ByRef Index As Short, ByVal newScrollValue As Integer)
+	Private Sub hscrDac_ThumbTrack(ByRef Index As Short, ByVal newScrollValue As Integer)
 		If InitMode Then Exit Sub
 		hscrDac(Index).Value = newScrollValue
 		SetDac(Index)
@@ -71,7 +71,7 @@ Friend Class frmDAC
         ' ThumbTrack writes on every drag step; other scroll kinds write once at EndScroll.
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
-                hscrDac_Scroll_Renamed(Index, eventArgs.NewValue)
+                hscrDac_ThumbTrack(Index, eventArgs.NewValue)
 
             Case System.Windows.Forms.ScrollEventType.EndScroll
                 hscrDac_Change(Index, eventArgs.NewValue)

@@ -85,7 +85,7 @@ Friend Class frmEeprom
     Private Sub ScrAdrs_Change(ByVal newScrollValue As Integer)
         SelectAdrs()
     End Sub
-    Private Sub ScrAdrs_Scroll_Renamed(ByVal newScrollValue As Integer)
+    Private Sub ScrAdrs_ThumbTrack(ByVal newScrollValue As Integer)
         ScrAdrs.Value = newScrollValue
         SelectAdrs()
     End Sub
@@ -97,7 +97,7 @@ Friend Class frmEeprom
     Private Sub ScrData_Change(ByVal newScrollValue As Integer)
         ChangeData()
     End Sub
-    Private Sub ScrData_Scroll_Renamed(ByVal newScrollValue As Integer)
+    Private Sub ScrData_ThumbTrack(ByVal newScrollValue As Integer)
         ScrData.Value = newScrollValue
         ChangeData()
     End Sub
@@ -108,7 +108,7 @@ Friend Class frmEeprom
         ' ignored.
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
-                ScrAdrs_Scroll_Renamed(NewScrollValue)
+                ScrAdrs_ThumbTrack(NewScrollValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
                 ScrAdrs_Change(NewScrollValue)
         End Select
@@ -118,7 +118,7 @@ Friend Class frmEeprom
         Dim NewScrollValue As Integer = eventArgs.NewValue
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
-                ScrData_Scroll_Renamed(NewScrollValue)
+                ScrData_ThumbTrack(NewScrollValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
                 ScrData_Change(NewScrollValue)
         End Select

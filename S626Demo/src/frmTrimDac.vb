@@ -16,46 +16,46 @@ Friend Class frmTrimDac
     End Sub
     Private Sub SelectAdrs()
         Dim PhysAdrs As Short
-        Dim Function_Renamed As String
+        Dim AdrsFunction As String
 		Dim ScrVal As Short
 
-        Function_Renamed = ""
+        AdrsFunction = ""
         ' The logical index 0 to 10 matches the ScrAdrs range. Physical addresses follow a
         ' different order.
         Select Case ScrAdrs.Value
             Case 0
                 PhysAdrs = 10
-                Function_Renamed = "ADC offset"
+                AdrsFunction = "ADC offset"
             Case 1
                 PhysAdrs = 9
-                Function_Renamed = "ADC 10V gain"
+                AdrsFunction = "ADC 10V gain"
             Case 2
                 PhysAdrs = 8
-                Function_Renamed = "ADC 5V gain"
+                AdrsFunction = "ADC 5V gain"
             Case 3
                 PhysAdrs = 2
-                Function_Renamed = "DAC0 offset"
+                AdrsFunction = "DAC0 offset"
             Case 4
                 PhysAdrs = 3
-                Function_Renamed = "DAC1 offset"
+                AdrsFunction = "DAC1 offset"
             Case 5
                 PhysAdrs = 6
-                Function_Renamed = "DAC2 offset"
+                AdrsFunction = "DAC2 offset"
             Case 6
                 PhysAdrs = 7
-                Function_Renamed = "DAC3 offset"
+                AdrsFunction = "DAC3 offset"
             Case 7
                 PhysAdrs = 0
-                Function_Renamed = "DAC0 gain"
+                AdrsFunction = "DAC0 gain"
             Case 8
                 PhysAdrs = 1
-                Function_Renamed = "DAC1 gain"
+                AdrsFunction = "DAC1 gain"
             Case 9
                 PhysAdrs = 4
-                Function_Renamed = "DAC2 gain"
+                AdrsFunction = "DAC2 gain"
             Case 10
                 PhysAdrs = 5
-                Function_Renamed = "DAC3 gain"
+                AdrsFunction = "DAC3 gain"
         End Select
         'Init flag
         InitMode = True
@@ -70,7 +70,7 @@ Friend Class frmTrimDac
         InitMode = False
         LblLogicalAdrs.Text = VB6.Format(ScrAdrs.Value, "")
         LblPhysicalAdrs.Text = VB6.Format(PhysAdrs, "")
-        LblFunction.Text = Function_Renamed
+        LblFunction.Text = AdrsFunction
     End Sub
     Private Sub BtnWrite_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BtnWrite.Click
         Dim E2Adrs As Short
@@ -106,7 +106,7 @@ Friend Class frmTrimDac
     Private Sub ScrAdrs_Change(ByVal newScrollValue As Integer)
         SelectAdrs()
     End Sub
-    Private Sub ScrAdrs_Scroll_Renamed(ByVal newScrollValue As Integer)
+    Private Sub ScrAdrs_ThumbTrack(ByVal newScrollValue As Integer)
         ScrAdrs.Value = newScrollValue
         SelectAdrs()
     End Sub
@@ -129,7 +129,7 @@ Friend Class frmTrimDac
     Private Sub ScrData_Change(ByVal newScrollValue As Integer)
         ChangeData()
     End Sub
-    Private Sub ScrData_Scroll_Renamed(ByVal newScrollValue As Integer)
+    Private Sub ScrData_ThumbTrack(ByVal newScrollValue As Integer)
         ScrData.Value = newScrollValue
         ChangeData()
     End Sub
@@ -137,7 +137,7 @@ Friend Class frmTrimDac
     Private Sub ScrAdrs_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles ScrAdrs.Scroll
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
-                ScrAdrs_Scroll_Renamed(eventArgs.NewValue)
+                ScrAdrs_ThumbTrack(eventArgs.NewValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
                 ScrAdrs_Change(eventArgs.NewValue)
         End Select
@@ -146,7 +146,7 @@ Friend Class frmTrimDac
         ' ThumbTrack writes on every drag step. Other event types except EndScroll are ignored.
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
-                ScrData_Scroll_Renamed(eventArgs.NewValue)
+                ScrData_ThumbTrack(eventArgs.NewValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
                 ScrData_Change(eventArgs.NewValue)
         End Select

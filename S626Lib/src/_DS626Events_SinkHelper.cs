@@ -25,19 +25,19 @@ namespace S626Lib
             }
         }
 
-        public void IndexCapture(short boardId)
+        public void IndexCapture(short chan)
         {
             if (this.m_IndexCaptureDelegate != null)
             {
-                this.m_IndexCaptureDelegate(boardId);
+                this.m_IndexCaptureDelegate(chan);
             }
         }
 
-        public void OverflowCapture(short boardId)
+        public void OverflowCapture(short chan)
         {
             if (this.m_OverflowCaptureDelegate != null)
             {
-                this.m_OverflowCaptureDelegate(boardId);
+                this.m_OverflowCaptureDelegate(chan);
             }
         }
     }
