@@ -26,7 +26,7 @@ Public NotInheritable Class AboutBox1
         Version = bd.GetDriverVersion()
         ' A zero result is reported as the board not being open, so version 0.0.0 is never shown.
         If Version = 0 Then
-            LabelDriverVersion.Text = String.Format("Driver Version: board must be open")
+            LabelDriverVersion.Text = "Driver Version: board must be open"
         Else
             ' For example, 312 shows as 3.1.2; each part is masked to the range 0-15.
             LabelDriverVersion.Text = String.Format("Driver Version {0}.{1}.{2}", (Version \ 100) And 15, ((Version Mod 100) \ 10) And 15, (Version Mod 10) And 15)

@@ -52,10 +52,9 @@ Partial Friend Class frmADC
 	Public WithEvents _optLast_9 As System.Windows.Forms.RadioButton
 
 	''' <summary>
-	''' Only bit 7 is set (&amp;H80 = 128). The S suffix types the literal as Short, and it widens
-	''' to Integer without change.
+	''' Only bit 7 is set (&amp;H80 = 128).
 	''' </summary>
-	Const EOPL As Integer = &H80S
+	Const EOPL As Integer = &H80
 
 	Private InitMode As Boolean
 

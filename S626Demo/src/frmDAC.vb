@@ -44,8 +44,8 @@ Friend Class frmDAC
 	Private Sub ShowDacValue(ByVal Chan As Short)
         ' The reachable top is Maximum minus LargeChange plus one, 8440 - 250 + 1 = 8191, so codes
         ' span ±8191 and map to ±10 V; 4096 shows 5.00061.
-        txtVolts(Chan).Text = VB6.Format(CDbl(hscrDac(Chan).Value) / 8191 * 10, "#0.00000")
-        txtValue(Chan).Text = StrHex(CInt(hscrDac(Chan).Value), 4)
+        txtVolts(Chan).Text = VB6.Format(hscrDac(Chan).Value / 8191 * 10, "#0.00000")
+        txtValue(Chan).Text = StrHex(hscrDac(Chan).Value, 4)
 	End Sub
 	
 	Private Sub SetDac(ByRef Index As Short)

@@ -15,7 +15,7 @@ Partial Friend Class frmDin
 
 		For ChanNum = 0 To 47
 			' The reading becomes the CheckState directly: 0 shows unchecked, 1 checked.
-			chkDIN(ChanNum).CheckState = S626Demo.Module1.bd.get_DIOReadChan(ChanNum)
+			chkDIN(ChanNum).CheckState = bd.get_DIOReadChan(ChanNum)
 		Next ChanNum
 
 	End Sub

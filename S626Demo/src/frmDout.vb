@@ -24,7 +24,7 @@ Friend Class frmDout
 		InitMode = True ' ignore checkbox changes while initializing the form
 		' Bounds match the 48 checkbox indices, 0 to 47.
 		For i = 0 To 47
-			chkDOut(i).CheckState = CShort(bd.get_DIOWriteChan(i))
+			chkDOut(i).CheckState = bd.get_DIOWriteChan(i)
 		Next i
 		InitMode = False
 	End Sub

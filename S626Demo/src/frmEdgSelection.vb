@@ -24,7 +24,7 @@ Friend Class frmEdgSelection
 		' back to the board.
 		InitMode = True
 		For chan = 0 To 39
-		  chkEdg(chan).CheckState = -CDbl(bd.get_DIOChanEdge(chan))
+		  chkEdg(chan).CheckState = -CShort(bd.get_DIOChanEdge(chan))
 		Next chan
 		InitMode = False
 		

@@ -103,24 +103,22 @@ Friend Class frmEeprom
     End Sub
 
     Private Sub ScrAdrs_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles ScrAdrs.Scroll
-        Dim NewScrollValue As Integer = eventArgs.NewValue
         ' Refreshes while the thumb is dragged and again on EndScroll; all other scroll types are
         ' ignored.
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
-                ScrAdrs_ThumbTrack(NewScrollValue)
+                ScrAdrs_ThumbTrack(eventArgs.NewValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
-                ScrAdrs_Change(NewScrollValue)
+                ScrAdrs_Change(eventArgs.NewValue)
         End Select
     End Sub
 
     Private Sub ScrData_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles ScrData.Scroll
-        Dim NewScrollValue As Integer = eventArgs.NewValue
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
-                ScrData_ThumbTrack(NewScrollValue)
+                ScrData_ThumbTrack(eventArgs.NewValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
-                ScrData_Change(NewScrollValue)
+                ScrData_Change(eventArgs.NewValue)
         End Select
     End Sub
 End Class

@@ -293,7 +293,7 @@ EventExitSub:
         If mnuCapEdgesStatus.Checked Then frmCapEdgesStatus.FormUpdate()
         Flags = bd.GetErrors()
         LblErrorFlags.Text = StrHex(Flags, 8)
-        LblErrorFlags.ForeColor = System.Drawing.ColorTranslator.FromOle(CInt(VB.IIf(Flags = 0, System.Drawing.ColorTranslator.ToOle(System.Drawing.Color.Black), System.Drawing.ColorTranslator.ToOle(System.Drawing.Color.Red))))
+        LblErrorFlags.ForeColor = VB.IIf(Flags = 0, System.Drawing.Color.Black, System.Drawing.Color.Red)
     End Sub
 
 End Class

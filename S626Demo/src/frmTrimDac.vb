@@ -17,7 +17,6 @@ Friend Class frmTrimDac
     Private Sub SelectAdrs()
         Dim PhysAdrs As Short
         Dim AdrsFunction As String
-		Dim ScrVal As Short
 
         AdrsFunction = ""
         ' The logical index 0 to 10 matches the ScrAdrs range. Physical addresses follow a
@@ -61,11 +60,9 @@ Friend Class frmTrimDac
         InitMode = True
 		' InitMode stays set until the slider is loaded, so ChangeData does not write the value
 		' just read back to the board.
-		ScrVal = bd.get_TrimDacSetpoint(PhysAdrs)
-
 		' Abs keeps a negative setpoint inside the slider's 0 to 255 range. A value above 255
 		' would still make the assignment throw.
-		ScrData.Value = System.Math.Abs(ScrVal)
+		ScrData.Value = System.Math.Abs(bd.get_TrimDacSetpoint(PhysAdrs))
 		ChangeData()
         InitMode = False
         LblLogicalAdrs.Text = VB6.Format(ScrAdrs.Value, "")
@@ -119,10 +116,7 @@ Friend Class frmTrimDac
 
 			' The physical address is parsed back from the label that SelectAdrs fills, so
 			' SelectAdrs must run first. CShort throws on an empty label.
-			Dim val1 As Short = CShort(LblPhysicalAdrs.Text)
-			Dim val2 As Short = ScrData.Value
-
-			bd.set_TrimDacSetpoint(val1, val2)
+			bd.set_TrimDacSetpoint(CShort(LblPhysicalAdrs.Text), ScrData.Value)
 
 		End If
     End Sub

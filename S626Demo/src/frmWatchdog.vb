@@ -7,11 +7,11 @@ Friend Class frmWatchdog
 	Inherits System.Windows.Forms.Form
 	
     Private Sub chkEnable_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkEnable.CheckStateChanged
-        S626Demo.bd.WatchdogEnable = chkEnable.CheckState
+        bd.WatchdogEnable = chkEnable.CheckState
 	End Sub
 	
     Private Sub cmdWatchdogClear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdWatchdogClear.Click
-        S626Demo.bd.WatchdogReset()
+        bd.WatchdogReset()
 	End Sub
 	
     Private Sub frmWatchdog_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -25,7 +25,7 @@ Friend Class frmWatchdog
 	Private Sub optPeriod_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optPeriod.CheckedChanged
 		If eventSender.Checked Then
             Dim Index As Short = optPeriod.GetIndex(eventSender)
-            S626Demo.bd.WatchdogPeriod = Index
+            bd.WatchdogPeriod = Index
 		End If
 	End Sub
 	
@@ -34,12 +34,12 @@ Friend Class frmWatchdog
 	''' board's watchdog settings.
 	''' </summary>
 	Private Sub frmWatchdog_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-		chkEnable.CheckState = Math.Abs(CInt(S626Demo.bd.WatchdogEnable))
-		optPeriod(S626Demo.bd.WatchdogPeriod).Checked = True
+		chkEnable.CheckState = Math.Abs(CInt(bd.WatchdogEnable))
+		optPeriod(bd.WatchdogPeriod).Checked = True
 	End Sub
 	
 	Public Sub FormUpdate()
         ' Abs turns -1 into 1 (Checked); 0 stays Unchecked.
-        chkTimedOut.CheckState = Math.Abs(CInt(S626Demo.bd.WatchdogTimedOut))
+        chkTimedOut.CheckState = Math.Abs(CInt(bd.WatchdogTimedOut))
 	End Sub
 End Class

@@ -23,7 +23,7 @@ namespace S626Lib
             // Interface ID of the event interface. The connection point is looked up by it, so it
             // must match the control's source interface.
             Guid riid = new Guid(new byte[] { 
-                0xfc, 0x5c, 0x66, 200, 0xa3, 0x4a, 0xa1, 0x4f, 0xa5, 0xae, 0xfe, 0, 0xb9, 0x9b, 0x2b, 0x87
+                0xfc, 0x5c, 0x66, 0xc8, 0xa3, 0x4a, 0xa1, 0x4f, 0xa5, 0xae, 0xfe, 0, 0xb9, 0x9b, 0x2b, 0x87
              });
             this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out ppcp);
             this.m_ConnectionPoint = ppcp;
